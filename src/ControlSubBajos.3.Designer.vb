@@ -1,0 +1,4 @@
+Partial Class ControlSubBajos
+    Inherits System.Windows.Forms.UserControl
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class obvobex
+    Inherits System.Windows.Forms.Form
+
+End Class
