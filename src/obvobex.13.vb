@@ -222,6 +222,39 @@ Partial Public Class obvobex
         End If
     End Sub
 
+    ''' <summary>
+    ''' Rebuilds proyecto from the project as it is now, because some callers hold an older text
+    ''' in it, writes it to ruta, and remembers ruta as the place the project is saved.
+    ''' </summary>
+    Public Sub escribeProyectoADisco(ByVal ruta As String)
+        guarda_variable_proyecto()
+        Dim escritor As New IO.StreamWriter(ruta)
+        escritor.Write(proyecto)
+        escritor.Close()
+        ruta_proyecto_guardado = ruta
+        proyecto_guardado_boolean = True
+    End Sub
+
+    Private Sub boton_nuevo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
+        manejadorNewFile()
+    End Sub
+
+    Private Sub boton_abrir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
+        manejadorOpenFile()
+    End Sub
+
+    ''' <summary>
+    ''' The same steps as the "Yes" of confirmQuit: a saved project is rewritten where it was
+    ''' saved, a new one asks for a file name.
+    ''' </summary>
+    Private Sub boton_guardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        If proyecto_guardado_boolean Then
+            escribeProyectoADisco(ruta_proyecto_guardado)
+        Else
+            muestraDialogoParaGuardarProyecto()
+        End If
+    End Sub
+
     Private Sub manejadorNewFile()
         Dim okToProceed As Boolean
         ' confirmQuit has no declared return type, so the result is boxed and converted back to

@@ -329,14 +329,12 @@ Partial Public Class obvobex
 
         If My.Computer.FileSystem.FileExists("C:/Elipsis_audio/settings3") = True Then My.Computer.FileSystem.DeleteFile("C:/Elipsis_audio/settings3")
 
-        ' Windows paths ignore case and accept both slash kinds, so these spellings all name one
-        ' folder.
-        If Not My.Computer.FileSystem.DirectoryExists("c:/Elipsis_audio") Then My.Computer.FileSystem.CreateDirectory("c:/Elipsis_audio")
+        If Not My.Computer.FileSystem.DirectoryExists("C:/Elipsis_audio") Then My.Computer.FileSystem.CreateDirectory("C:/Elipsis_audio")
         Dim file As System.IO.FileStream
-        file = System.IO.File.Create("c:\Elipsis_audio/settings3")
+        file = System.IO.File.Create("C:/Elipsis_audio/settings3")
         file.Close()
 
-        Dim ratonera As New StreamWriter("c:/Elipsis_audio/settings3")
+        Dim ratonera As New StreamWriter("C:/Elipsis_audio/settings3")
         ' Each entry is the key, then its value, then a ":" terminator, and brasafen reads it
         ' back. For example: "idiomaingles:unidad_de_medida1:".
         ratonera.Write("idioma" & idioma & ":")
@@ -346,7 +344,7 @@ Partial Public Class obvobex
     End Sub
     Sub revision_de_settings()
 
-        If My.Computer.FileSystem.DirectoryExists("C:\Elipsis_audio") = True Then
+        If My.Computer.FileSystem.DirectoryExists("C:/Elipsis_audio") = True Then
             If My.Computer.FileSystem.FileExists("C:/Elipsis_audio/settings3") = True Then
                 Dim leo As StreamReader = New StreamReader("C:/Elipsis_audio/settings3")
 
@@ -373,8 +371,9 @@ Partial Public Class obvobex
 
 
                 If Not brasafen("unidad_de_medida", texto_extraido_idioma).Equals("error") Then
-                    ' Set before CheckBox19 is changed, so the handlers that test this flag return
-                    ' early. It is not cleared here.
+                    ' Set while CheckBox19 is changed, so the handlers that test this flag return
+                    ' early, and put back afterwards.
+                    Dim deshabilitacionEstaba As Boolean = controles_deshabilitados
                     controles_deshabilitados = True
 
                     ' A stored factor of 1 means metric; any other value selects imperial.
@@ -386,11 +385,29 @@ Partial Public Class obvobex
                         cambio_de_unidad_de_medida("imperial")
                         CheckBox19.Checked = True
                     End If
+                    controles_deshabilitados = deshabilitacionEstaba
                 End If
 
 
             End If
         End If
+    End Sub
+    ''' <summary>
+    ''' "imperial" shows positions in feet (unidad_de_medida = pies_corrector); any other value
+    ''' shows metres. The model stays in metres; only what is shown is redone.
+    ''' </summary>
+    Public Sub cambio_de_unidad_de_medida(ByVal unidad As String)
+        If unidad = "imperial" Then
+            unidad_de_medida = pies_corrector
+            letra_de_unidad_de_medida = letra_de_pies
+        Else
+            unidad_de_medida = 1
+            letra_de_unidad_de_medida = letra_de_metros
+        End If
+
+        Controles.actualizar()
+        borrar_campo()
+        DIBUJADOR()
     End Sub
 
     Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click

@@ -307,6 +307,34 @@ Partial Public Class obvobex
             dibujar_line_array_INSTALACION()
         End If
     End Sub
+    ''' <summary>
+    ''' Redraws the installation view: PictureBox8 is cleared, then the outline of each active box
+    ''' of the line array is drawn with the view of vision, as dibujaLineArray does for PictureBox1.
+    ''' </summary>
+    Public Sub dibujar_line_array_INSTALACION()
+        Dim bmp As Bitmap
+        Dim grafico As Graphics
+        Dim j, k As Integer
+        Dim p1, p2 As PointF
+        borrar_instalacion()
+        bmp = CType(PictureBox8.Image, Bitmap)
+        grafico = Graphics.FromImage(bmp)
+        If lineArray.estado = True Then
+            For j = 1 To lineArray.numero_maximo_de_speakers
+                If lineArray.speaker(j).estado = True Then
+                    For k = 1 To lineArray.speaker(j).imagen.numero_de_lineas
+                        ' The last line is the sound ray, drawn only when rays are enabled.
+                        If k < lineArray.speaker(j).imagen.numero_de_lineas Or dibujar_rayos_array Then
+                            p1 = lineArray.speaker(j).imagen.p(lineArray.speaker(j).imagen.par_de_puntos(k).numero_1)
+                            p2 = lineArray.speaker(j).imagen.p(lineArray.speaker(j).imagen.par_de_puntos(k).numero_2)
+                            grafico.DrawLine(lapiz_array, CSng(vision.ordenada(p1.X)), CSng(vision.absisa(p1.Y, PictureBox8.Height)), CSng(vision.ordenada(p2.X)), CSng(vision.absisa(p2.Y, PictureBox8.Height)))
+                        End If
+                    Next k
+                End If
+            Next j
+        End If
+        PictureBox8.Invalidate()
+    End Sub
 
 
     Private Sub aceptar_creararray_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles aceptar_creararray.Click
