@@ -474,6 +474,11 @@ Partial Public Class obvobex
 
         numero_de_humanos = 0
 
+        ' Surfaces drawn by hand use slots 0 to 30.
+        For superficie_nro = 0 To 30
+            Me.piso(superficie_nro) = New superficie
+        Next
+
         controlMicsX(1) = mx1
         controlMicsX(2) = mx2
         controlMicsX(3) = mx3

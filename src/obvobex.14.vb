@@ -266,6 +266,7 @@ Partial Public Class obvobex
         ' earlier ones.
         campo = dibujaRejillas(campo)
         campo = dibujaLineArray(campo)
+        campo = dibujaAudiencias(campo)
         campo = dibujaAudiencias2(campo)
         campo = dibujaSubs(campo)
         campo = dibujaMics(campo)
@@ -273,6 +274,12 @@ Partial Public Class obvobex
         campo.DrawImage(memoria, 0, 0)
 
         PictureBox1.Image = memoria
+        ' The drawn lines, surfaces and listeners, and the measuring line, go on the shown image,
+        ' over the rest, with the eraser's red on the item it would take.
+        dibuja_lineas()
+        dibuja_superficies()
+        dibuja_humanos()
+        dibuja_linea_medicion()
     End Sub
     Function dibujaAudiencias(ByVal campo As Graphics)
         Dim i As Integer

@@ -50,7 +50,7 @@ Partial Public Class obvobex
     Public lapiz_microfonos As New Pen(Color.Black, 0)
     Public lapiz_cuadradito_seleccion As New Pen(Color.Black, 0)
 
-    Public color_dibujos As Color = Color.White
+    Public color_dibujos As Color = Color.Black
     Public color_de_fondo_campo_sonoro As Color = Color.White
 
     ''' <summary>
