@@ -108,7 +108,7 @@ Partial Public Class obvobex
         frec(22) = frecm / (aca ^ 11)
         frec(23) = frecm * (aca ^ 12)
         frec(24) = frecm / (aca ^ 12)
-        If anchobanda.Text = "Banda Ancha" Then
+        If anchobanda.Text = "Wideband" Then
             frec(0) = CSng(40)
             frec(1) = CSng(80)
             frec(2) = CSng(100)
