@@ -1,0 +1,51 @@
+Imports System.Threading
+Imports WindowsApplication1
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The program's main window, started once as the program starts it (its default instance, shown,
+''' so obvobex_Load runs) on a thread of its own with a message loop. Every test works on it
+''' through En, which runs the test's code on that thread.
+''' </summary>
+Public Module Programa
+    Private ventana As obvobex
+    Private ReadOnly lista As New ManualResetEvent(False)
+
+    Private Sub Arrancar()
+        Dim hilo As New Thread(
+            Sub()
+                ventana = Global.WindowsApplication1.My.MyProject.Forms.obvobex
+                ventana.Show()
+                lista.Set()
+                Application.Run()
+            End Sub)
+        ' At the end of the run the window goes without its closing events, so no "save the
+        ' changes?" dialog is left waiting for an answer.
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() ventana.Invoke(New Action(AddressOf ventana.Dispose))
+        hilo.IsBackground = True
+        hilo.SetApartmentState(ApartmentState.STA)
+        hilo.Start()
+        lista.WaitOne()
+    End Sub
+
+    ''' <summary>Runs accion on the window's thread and returns its result.</summary>
+    Public Function En(Of T)(ByVal accion As Func(Of obvobex, T)) As T
+        SyncLock lista
+            If ventana Is Nothing Then Arrancar()
+        End SyncLock
+        Return CType(ventana.Invoke(Function() accion(ventana)), T)
+    End Function
+
+    Public Sub En(ByVal accion As Action(Of obvobex))
+        En(Function(f)
+               accion(f)
+               Return True
+           End Function)
+    End Sub
+
+    ''' <summary>Colour of a pixel of the sound field, in model metres.</summary>
+    Public Function ColorEn(ByVal f As obvobex, ByVal x As Double, ByVal y As Double) As Color
+        Return CType(f.PictureBox1.Image, Bitmap).GetPixel(CInt(f.ordenada(x)), CInt(f.absisa(y)))
+    End Function
+End Module
