@@ -21,8 +21,15 @@ Public Module Programa
                 Application.Run()
             End Sub)
         ' At the end of the run the window goes without its closing events, so no "save the
-        ' changes?" dialog is left waiting for an answer.
-        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() ventana.Invoke(New Action(AddressOf ventana.Dispose))
+        ' changes?" dialog is left waiting for an answer, and its message loop ends.
+        AddHandler AppDomain.CurrentDomain.DomainUnload,
+            Sub()
+                ventana.BeginInvoke(New Action(Sub()
+                                                   ventana.Dispose()
+                                                   Application.ExitThread()
+                                               End Sub))
+                hilo.Join(5000)
+            End Sub
         hilo.IsBackground = True
         hilo.SetApartmentState(ApartmentState.STA)
         hilo.Start()

@@ -13,6 +13,10 @@ Public Class ProyectoTests
 
     Private Shared Function RutaNueva() As String
         Directory.CreateDirectory(carpeta)
+        ' Mono's file dialogs open in the folder they remember in the user's settings; where that
+        ' folder is gone they open the virtual Desktop, which takes no typed path. They start here.
+        Dim configuracion = GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig")
+        configuracion.GetMethod("SetValue").Invoke(Nothing, New Object() {"FileDialog", "LastFolder", carpeta})
         Return Path.Combine(carpeta, Guid.NewGuid().ToString("N") & ".telmera")
     End Function
 
