@@ -36,12 +36,32 @@ Public Module Programa
         lista.WaitOne()
     End Sub
 
-    ''' <summary>Runs accion on the window's thread and returns its result.</summary>
+    ''' <summary>
+    ''' Runs accion on the window's thread and returns its result. A dialog that nobody answers
+    ''' would hold that thread: after a minute the test fails, naming the windows still open.
+    ''' </summary>
     Public Function En(Of T)(ByVal accion As Func(Of obvobex, T)) As T
         SyncLock lista
             If ventana Is Nothing Then Arrancar()
         End SyncLock
-        Return CType(ventana.Invoke(Function() accion(ventana)), T)
+        Dim resultado As T
+        Dim fallo As Exception = Nothing
+        Dim hecho = ventana.BeginInvoke(New Action(Sub()
+                                                       Try
+                                                           resultado = accion(ventana)
+                                                       Catch ex As Exception
+                                                           fallo = ex
+                                                       End Try
+                                                   End Sub))
+        If Not hecho.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(1)) Then
+            Dim abiertas As New List(Of String)
+            For Each forma As Form In Application.OpenForms
+                abiertas.Add(forma.Name & " """ & forma.Text & """")
+            Next
+            Throw New TimeoutException("The window's thread is still busy; open: " & String.Join(", ", abiertas))
+        End If
+        If fallo IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fallo).Throw()
+        Return resultado
     End Function
 
     Public Sub En(ByVal accion As Action(Of obvobex))
