@@ -11,12 +11,17 @@ Imports WindowsApplication1
 Public Module Programa
     Private ventana As obvobex
     Private ReadOnly lista As New ManualResetEvent(False)
+    Private falloAlArrancar As Exception
 
     Private Sub Arrancar()
         Dim hilo As New Thread(
             Sub()
-                ventana = Global.WindowsApplication1.My.MyProject.Forms.obvobex
-                ventana.Show()
+                Try
+                    ventana = Global.WindowsApplication1.My.MyProject.Forms.obvobex
+                    ventana.Show()
+                Catch ex As Exception
+                    falloAlArrancar = ex
+                End Try
                 lista.Set()
                 Application.Run()
             End Sub)
@@ -33,7 +38,8 @@ Public Module Programa
         hilo.IsBackground = True
         hilo.SetApartmentState(ApartmentState.STA)
         hilo.Start()
-        lista.WaitOne()
+        If Not lista.WaitOne(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The window did not open")
+        If falloAlArrancar IsNot Nothing Then Throw New Exception("The window did not open", falloAlArrancar)
     End Sub
 
     ''' <summary>
