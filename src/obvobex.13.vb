@@ -661,10 +661,9 @@ Partial Public Class obvobex
         xderecho = xderecha_aux
         yarriba = yarriba_aux
         yabajo = yaux
-        ' Order matters: clear, draw the field, then draw the lines on top.
+        ' Order matters: clear, then draw the field, which draws the lines on top.
         borrar_campo()
         DIBUJADOR()
-        dibuja_lineas()
 
     End Sub
 
@@ -728,7 +727,6 @@ Partial Public Class obvobex
 
         borrar_campo()
         DIBUJADOR()
-        dibuja_lineas()
     End Sub
 
     Private Sub zoomout_aereo()
@@ -818,7 +816,6 @@ Partial Public Class obvobex
 
         borrar_campo()
         DIBUJADOR()
-        dibuja_lineas()
     End Sub
 
     Private Sub zoomout2()
@@ -870,7 +867,6 @@ Partial Public Class obvobex
 
         borrar_campo()
         DIBUJADOR()
-        dibuja_lineas()
 
     End Sub
 
