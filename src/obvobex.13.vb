@@ -279,6 +279,7 @@ Partial Public Class obvobex
         ' Raised while the fields change one by one, and lowered only after the controls and the
         ' frequency response have been refreshed.
         controles_deshabilitados = True
+        proyecto_guardado_boolean = False
         lineArray.model = Modelos.lineArrayModel(1)
         ' The angle controls are refreshed right after the model changes and before the other
         ' fields, in the same order abre_archivo_proyecto uses.
@@ -373,6 +374,7 @@ Partial Public Class obvobex
         ' A file whose first line is not codigo_save is ignored without a message. This happens
         ' before any state is touched.
         If primera_linea_txt <> codigo_save Then
+            miStreamReader2.Close()
             Exit Sub
         End If
 
@@ -439,6 +441,9 @@ Partial Public Class obvobex
             audiencia(i).p2.X = Val(miStreamReader2.ReadLine)
             audiencia(i).p2.Y = Val(miStreamReader2.ReadLine)
         Next
+        miStreamReader2.Close()
+        ruta_proyecto_guardado = ruta
+        proyecto_guardado_boolean = True
 
         Controles.actualizar()
         variacion_respuesta_frecuencia()

@@ -143,6 +143,31 @@ Public Class ProyectoTests
            End Sub)
     End Sub
 
+    ''' <summary>Issue 11: Save goes by the project's own file, which New forgets and Open records.</summary>
+    <Fact>
+    Public Sub Guardar_tras_Nuevo_pide_un_nombre_y_tras_Abrir_reescribe_el_archivo_abierto()
+        Dim ruta = RutaNueva()
+        Dim otra = RutaNueva()
+        EnYDeshacer(Sub(f)
+               Cambiar(f)
+               f.escribeProyectoADisco(ruta)
+               Dim c As New Contestador(Escribir(otra))
+               f.Button22.PerformClick()
+               Controles.controlLineArray.numerodeclusters.Value = 10
+               f.Button19.PerformClick()
+               Assert.Equal(0, c.Terminar())
+               Assert.Equal("12", Leer(f, ruta)(1))
+               Assert.Equal("10", Leer(f, otra)(1))
+
+               c = New Contestador(Escribir(ruta))
+               f.Button21.PerformClick()
+               Controles.controlLineArray.numerodeclusters.Value = 14
+               f.Button19.PerformClick()
+               Assert.Equal(0, c.Terminar())
+               Assert.Equal("14", Leer(f, ruta)(1))
+           End Sub)
+    End Sub
+
     ''' <summary>obvobex_Load opens its argument while it holds a reader of its own on the file.</summary>
     <Fact>
     Public Sub Un_proyecto_dado_al_arrancar_se_abre_como_en_obvobex_Load()
