@@ -1,6 +1,4 @@
-Imports System.Diagnostics
 Imports System.Reflection
-Imports System.Threading
 Imports WindowsApplication1
 
 ''' <summary>
@@ -47,12 +45,6 @@ Public Class DibujoTests
         f.lapiz_superficies.Color = Color.Black
         f.borrar_campo()
         f.DIBUJADOR()
-    End Sub
-
-    ''' <summary>Runs xdotool on the test's display: it moves and presses the real mouse.</summary>
-    Private Sub Xdotool(ByVal argumentos As String)
-        Process.Start(New ProcessStartInfo("xdotool", argumentos) With {.UseShellExecute = False}).WaitForExit()
-        Thread.Sleep(500)
     End Sub
 
     <Fact>

@@ -1,22 +1,6 @@
 ''' <summary>Issue 8: the designer parts of the main window (crossover, drawing tools, x, installation view).</summary>
 Public Class DisenoTests
 
-    ''' <summary>Raises a control's event through its protected On... method, as the mouse would.</summary>
-    Private Shared Sub Levantar(ByVal control As Control, ByVal metodo As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(metodo, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic, Nothing, New Type() {e.GetType()}, Nothing).Invoke(control, New Object() {e})
-    End Sub
-
-    Private Shared Function Pixeles(ByVal imagen As Image) As Integer()
-        Dim bmp = CType(imagen, Bitmap)
-        Dim lista As New List(Of Integer)
-        For px = 0 To bmp.Width - 1
-            For py = 0 To bmp.Height - 1
-                lista.Add(bmp.GetPixel(px, py).ToArgb())
-            Next
-        Next
-        Return lista.ToArray()
-    End Function
-
     <Fact>
     Public Sub El_crossover_a_la_vista_cambia_la_respuesta_de_frecuencia()
         En(Sub(f)

@@ -1,3 +1,4 @@
+Imports System.Diagnostics
 Imports System.Threading
 Imports WindowsApplication1
 
@@ -75,6 +76,53 @@ Public Module Programa
                accion(f)
                Return True
            End Function)
+    End Sub
+
+    ''' <summary>
+    ''' Runs accion on the window, then puts back the project it found (through a file of its own),
+    ''' so the other tests see the program as before.
+    ''' </summary>
+    Public Sub EnYDeshacer(ByVal accion As Action(Of obvobex))
+        Dim copia = IO.Path.GetTempFileName()
+        Dim antes As Object() = En(Function(f)
+                                       Dim texto = f.proyecto
+                                       f.guarda_variable_proyecto()
+                                       IO.File.WriteAllText(copia, f.proyecto)
+                                       Return New Object() {texto, f.proyecto_guardado_boolean, f.ruta_proyecto_guardado}
+                                   End Function)
+        Try
+            En(accion)
+        Finally
+            En(Sub(f)
+                   f.abre_archivo_proyecto(copia)
+                   f.proyecto = antes(0)
+                   f.proyecto_guardado_boolean = antes(1)
+                   f.ruta_proyecto_guardado = antes(2)
+               End Sub)
+            IO.File.Delete(copia)
+        End Try
+    End Sub
+
+    ''' <summary>Raises a control's event through its protected On... method, as the mouse or the keyboard would.</summary>
+    Public Sub Levantar(ByVal control As Control, ByVal metodo As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(metodo, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic, Nothing, New Type() {e.GetType()}, Nothing).Invoke(control, New Object() {e})
+    End Sub
+
+    Public Function Pixeles(ByVal imagen As Image) As Integer()
+        Dim bmp = CType(imagen, Bitmap)
+        Dim lista As New List(Of Integer)
+        For px = 0 To bmp.Width - 1
+            For py = 0 To bmp.Height - 1
+                lista.Add(bmp.GetPixel(px, py).ToArgb())
+            Next
+        Next
+        Return lista.ToArray()
+    End Function
+
+    ''' <summary>Runs xdotool on the test's display: it moves and presses the real mouse.</summary>
+    Public Sub Xdotool(ByVal argumentos As String)
+        Process.Start(New ProcessStartInfo("xdotool", argumentos) With {.UseShellExecute = False}).WaitForExit()
+        Thread.Sleep(500)
     End Sub
 
     ''' <summary>Colour of a pixel of the sound field, in model metres.</summary>

@@ -20,30 +20,6 @@ Public Class ProyectoTests
         Return Path.Combine(carpeta, Guid.NewGuid().ToString("N") & ".telmera")
     End Function
 
-    ''' <summary>
-    ''' Runs accion on the window, then puts back the project it found (through a file of its own),
-    ''' so the other tests see the program as before.
-    ''' </summary>
-    Private Shared Sub EnYDeshacer(ByVal accion As Action(Of obvobex))
-        Dim copia = RutaNueva()
-        Dim antes As Object() = En(Function(f)
-                                       Dim texto = f.proyecto
-                                       f.guarda_variable_proyecto()
-                                       File.WriteAllText(copia, f.proyecto)
-                                       Return New Object() {texto, f.proyecto_guardado_boolean, f.ruta_proyecto_guardado}
-                                   End Function)
-        Try
-            En(accion)
-        Finally
-            En(Sub(f)
-                   f.abre_archivo_proyecto(copia)
-                   f.proyecto = antes(0)
-                   f.proyecto_guardado_boolean = antes(1)
-                   f.ruta_proyecto_guardado = antes(2)
-               End Sub)
-        End Try
-    End Sub
-
     ''' <summary>12 boxes, mic 1 on at (30, 0), sub 1 placed at (20, 2), audience 2 from (20, 8.3) to (40, 8.3).</summary>
     Private Shared Sub Cambiar(ByVal f As obvobex)
         Controles.controlLineArray.numerodeclusters.Value = 12

@@ -1,0 +1,36 @@
+Imports WindowsApplication1
+
+''' <summary>Issue 12: a row of the Subs tab places, moves and turns its sub, and "Generar" computes the field with it.</summary>
+Public Class SubsTests
+
+    <Fact>
+    Public Sub Una_fila_pone_el_sub_en_la_memoria_lo_mueve_lo_gira_y_Generar_lo_suma_al_campo()
+        EnYDeshacer(Sub(f)
+               f.tabprincipal.SelectedTab = f.TabPage4
+               f.cajafrecuencia.Value = 63
+               Try
+                   f.botongenerar.PerformClick()
+                   Dim sinSub = ColorEn(f, 22, 4).ToArgb()
+                   f.xmemoria.Text = ""
+                   f.ymemoria.Text = ""
+                   f.sets_bajos(2).PerformClick()
+                   Assert.True(f.subbajo(2).estado And f.controlBajosEstado(2).Checked)
+                   Assert.Equal(New PointF(0, 0), f.subbajo(2).imagen.ubicacion)
+
+                   f.controlBajosX(2).Value = 20
+                   f.controlBajosY(2).Value = 2
+                   Assert.Equal(New PointF(20, 2), f.subbajo(2).imagen.ubicacion)
+                   Dim recto = Pixeles(f.PictureBox1.Image)
+                   f.controlBajosRotacion(2).Value = 45
+                   Assert.Equal(45.0, CDbl(f.subbajo(2).imagen.rotacion))
+                   Assert.NotEqual(recto, Pixeles(f.PictureBox1.Image))
+
+                   f.botongenerar.PerformClick()
+                   Assert.NotEqual(sinSub, ColorEn(f, 22, 4).ToArgb())
+               Finally
+                   f.cajafrecuencia.Value = 1000
+                   f.tabprincipal.SelectedTab = f.TabPage3
+               End Try
+           End Sub)
+    End Sub
+End Class
