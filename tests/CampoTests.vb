@@ -6,11 +6,6 @@ Imports WindowsApplication1
 ''' </summary>
 Public Class CampoTests
 
-    ''' <summary>Moves the pointer, with no button down, to (x, y) in metres of the field.</summary>
-    Private Shared Sub Mover(ByVal f As obvobex, ByVal x As Double, ByVal y As Double)
-        Levantar(f.PictureBox1, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, CInt(f.ordenada(x)), CInt(f.absisa(y)), 0))
-    End Sub
-
     Private Shared Sub Tecla(ByVal f As obvobex, ByVal tecla As Keys)
         Levantar(f.PictureBox1, "OnPreviewKeyDown", New PreviewKeyDownEventArgs(tecla))
     End Sub
@@ -32,11 +27,11 @@ Public Class CampoTests
         EnYDeshacer(Sub(f)
                Dim v = Vista(f)
                Try
-                   Mover(f, 20, 2)
+                   Raton(f, "OnMouseMove", 20, 2)
                    Assert.Equal(20.0, Val(f.xinmediato.Text), 1)
                    Assert.Equal(2.0, Val(f.yinmediato.Text), 1)
                    Tecla(f, Keys.D1)
-                   Mover(f, 30, 4)
+                   Raton(f, "OnMouseMove", 30, 4)
                    Tecla(f, Keys.D0)
                    Assert.True(f.subbajo(1).estado And f.controlBajosEstado(1).Checked)
                    Assert.Equal(20.0, f.subbajo(1).imagen.ubicacion.X, 1)
@@ -44,7 +39,7 @@ Public Class CampoTests
                    Assert.True(f.subbajo(10).estado And f.controlBajosEstado(10).Checked)
                    Assert.Equal(4.0, f.subbajo(10).imagen.ubicacion.Y, 1)
 
-                   Mover(f, 25, 1.5)
+                   Raton(f, "OnMouseMove", 25, 1.5)
                    Dim curva = Pixeles(f.respfrecuencia.Image)
                    Tecla(f, Keys.F1)
                    Assert.True(f.mic(1).estado And f.check_mic1.Checked)
@@ -53,7 +48,7 @@ Public Class CampoTests
                    Assert.Equal(25.0, Val(f.xmemoria.Text), 1)
                    Assert.NotEqual(curva, Pixeles(f.respfrecuencia.Image))
 
-                   Mover(f, 10, 8)
+                   Raton(f, "OnMouseMove", 10, 8)
                    Tecla(f, Keys.A)
                    Assert.Equal(10.0, f.lineArray.ubicacion.X, 1)
                    Assert.Equal(8.0, f.lineArray.ubicacion.Y, 1)

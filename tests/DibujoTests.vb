@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports WindowsApplication1
 
 ''' <summary>
@@ -10,12 +9,6 @@ Public Class DibujoTests
     Private ReadOnly negro As Integer = Color.Black.ToArgb()
     Private ReadOnly blanco As Integer = Color.White.ToArgb()
     Private ReadOnly rojo As Integer = Color.Red.ToArgb()
-
-    ''' <summary>Raises a mouse event of the field at (x, y) in metres, as the mouse would.</summary>
-    Private Sub Raton(ByVal f As obvobex, ByVal evento As String, ByVal x As Double, ByVal y As Double)
-        Dim e As New MouseEventArgs(MouseButtons.Left, 1, CInt(f.ordenada(x)), CInt(f.absisa(y)), 0)
-        GetType(Control).GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.PictureBox1, New Object() {e})
-    End Sub
 
     ''' <summary>Presses at (x1, y1), moves to (x2, y2) and lets go there; equal ends make a click.</summary>
     Private Sub Arrastra(ByVal f As obvobex, ByVal x1 As Double, ByVal y1 As Double, ByVal x2 As Double, ByVal y2 As Double)

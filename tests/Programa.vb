@@ -108,6 +108,14 @@ Public Module Programa
         GetType(Control).GetMethod(metodo, System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic, Nothing, New Type() {e.GetType()}, Nothing).Invoke(control, New Object() {e})
     End Sub
 
+    ''' <summary>
+    ''' Raises a mouse event of the field at (x, y) in metres, as the mouse would. The field's
+    ''' handlers read the buttons held from the real mouse, not from the event.
+    ''' </summary>
+    Public Sub Raton(ByVal f As obvobex, ByVal evento As String, ByVal x As Double, ByVal y As Double)
+        Levantar(f.PictureBox1, evento, New MouseEventArgs(MouseButtons.Left, 1, CInt(f.ordenada(x)), CInt(f.absisa(y)), 0))
+    End Sub
+
     Public Function Pixeles(ByVal imagen As Image) As Integer()
         Dim bmp = CType(imagen, Bitmap)
         Dim lista As New List(Of Integer)
