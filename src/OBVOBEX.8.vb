@@ -86,7 +86,7 @@ Partial Public Class obvobex
             cuantas_bandas = 6
         ElseIf anchobanda.Text = "2 Oct." Then
             cuantas_bandas = 12
-        ElseIf anchobanda.Text = "Banda Ancha/Wideband" Then
+        ElseIf anchobanda.Text = "Wideband" Then
             cuantas_bandas = 7
         Else
             cuantas_bandas = 0
@@ -155,7 +155,7 @@ Partial Public Class obvobex
 
         ' The fixed list below is only read up to index cuantas_bandas * 2, so for any band width
         ' only entries 0 to 2 * cuantas_bandas matter.
-        If anchobanda.Text = "Banda Ancha" Then
+        If anchobanda.Text = "Wideband" Then
             frecuencia_banda(0) = 40
             frecuencia_banda(1) = 80
             frecuencia_banda(2) = 100
@@ -206,9 +206,9 @@ Partial Public Class obvobex
                     vector.X = (vector.X / factorzoom) + xizquierdo
                     vector.Y = (vector.Y / factorzoom) + yabajo
                     ' The third-octave bracket is (lower, upper], so a value exactly on a centre
-                    ' such as 100 falls in 80-100. A frequency outside 20-20000 matches no branch
-                    ' and keeps the bracket from the previous evaluation.
-                    If (frecuencia_real >= 20 And frecuencia_real <= 25) Then
+                    ' such as 100 falls in 80-100. A frequency outside 20-20000 takes the nearest
+                    ' end bracket.
+                    If (frecuencia_real <= 25) Then
                         '1/3 de Octava, 20,34 - 24,59...
                         frec_sup_OBVOBEX = 25
                         frec_inf_OBVOBEX = 20
@@ -362,7 +362,7 @@ Partial Public Class obvobex
                         frec_sup_OBVOBEX = 16000
                         frec_inf_OBVOBEX = 12500
                         SevSE_OBVOBEX = 29
-                    ElseIf (frecuencia_real > 16000 And frecuencia_real <= 20000) Then
+                    ElseIf (frecuencia_real > 16000) Then
                         '1/3 de Octava, 16151,98 - 20299,09
                         frec_sup_OBVOBEX = 20000
                         frec_inf_OBVOBEX = 16000
@@ -639,7 +639,6 @@ Partial Public Class obvobex
                     ' field would leak into the next.
                     amplitud_imaginaria = 0
                     amplitud_real = 0
-                    centro_areita = False
                 Next indice 'este es el de las frecuencias por bandas
 
                 Dim base As Double
@@ -688,6 +687,8 @@ Partial Public Class obvobex
         Next j
 
         gr.DrawImage(imagen, 0, 0)
+        gr.Dispose()
+        lapizimagen.Dispose()
         PictureBox1.Image = imagen
         ' The field overwrites the grid, so the grid is redrawn after it.
         If grilladibujada = True Then
