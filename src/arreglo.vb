@@ -125,6 +125,7 @@ Public Class arreglo
       
 
         lapiz.DrawImage(imagen, 0, 0)
+        lapiz.Dispose()
         obvobex.PictureBox1.Image = imagen
 
 
