@@ -188,6 +188,7 @@ Partial Public Class bajos
             Else
                 coordenadax(i).Value = 0
                 coordenaday(i).Value = 0
+                coordenadax(i).Enabled = False
                 coordenaday(i).Enabled = False
 
 
@@ -258,6 +259,8 @@ Partial Public Class bajos
         Next
 
         g.DrawImage(bm, 0, 0)
+        fuente.Dispose()
+        g.Dispose()
         obvobex.PictureBox1.Image = bm
 
 
