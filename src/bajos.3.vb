@@ -59,6 +59,8 @@ Partial Public Class bajos
             End If
         Next
         g.DrawImage(bmp, 0, 0)
+        fuente.Dispose()
+        g.Dispose()
         obvobex.PictureBox1.Image = bmp
 
 
@@ -146,6 +148,8 @@ Partial Public Class bajos
         Dim p As New Pen(cambiador, 0)
         g.DrawLine(p, 10, 10, 100, 100)
         g.DrawImage(bmp, 0, 0)
+        p.Dispose()
+        g.Dispose()
         obvobex.PictureBox1.Image = bmp
         Return
 
