@@ -1490,9 +1490,9 @@ Else
   ' This branch runs only when angle falls outside 0 to 359. With the mapping above, that means
   ' exactly 360: the pointer is straight above the centre, or just right of it, close enough that
   ' anglevar rounds up to 90 (x = 1, y = 200 gives 89.71, which rounds to 90). The label then
-  ' reads "0-10", but every sector box is set to white.
+  ' reads "0-10", and that sector's box turns red like the first sector.
   rango = "0-10"
-  TextBox010.BackColor = System.Drawing.Color.White
+  TextBox010.BackColor = System.Drawing.Color.Red
   TextBox1020.BackColor = System.Drawing.Color.White
   TextBox2030.BackColor = System.Drawing.Color.White
   TextBox3040.BackColor = System.Drawing.Color.White
