@@ -182,7 +182,7 @@ Partial Public Class crearcaja
          y = 150
       ElseIf yy = -42 Then
          y = 161
-      Else : End
+      Else : Exit Sub
       End If
       ' Shifts left by 3 so the 7-pixel-wide column xx-3..xx+3 is centred on the given x, e.g. 23
       ' paints columns 20 to 26.
@@ -315,7 +315,7 @@ Partial Public Class crearcaja
       imagen2k.Image = imagengrabar6
       imagen4k.Image = imagengrabar7
       imagen8k.Image = imagengrabar8
-      imagen16k.Image = imagengrabar
+      imagen16k.Image = New System.Drawing.Bitmap(miimagendibuja)
 
       Dim a, b As Integer
       ' niv1 is indexed as (band 0 to 6, angle step 0 to 35), so it must be at least 7 by 36.
@@ -378,6 +378,37 @@ Partial Public Class crearcaja
       For a = 0 To 30
          niv2(a) = 0
       Next
+      t20.Text = 0
+      t25.Text = 0
+      t31.Text = 0
+      t40.Text = 0
+      t50.Text = 0
+      t63.Text = 0
+      t80.Text = 0
+      t100.Text = 0
+      t125.Text = 0
+      t160.Text = 0
+      t200.Text = 0
+      t250.Text = 0
+      t315.Text = 0
+      t400.Text = 0
+      t500.Text = 0
+      t630.Text = 0
+      t800.Text = 0
+      t1000.Text = 0
+      t1250.Text = 0
+      t1600.Text = 0
+      t2000.Text = 0
+      t2500.Text = 0
+      t3150.Text = 0
+      t4000.Text = 0
+      t5000.Text = 0
+      t6300.Text = 0
+      t8000.Text = 0
+      t10000.Text = 0
+      t12500.Text = 0
+      t16000.Text = 0
+      t20000.Text = 0
 
       End Sub
    Private Sub reseteartodo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles reseteartodo.Click
