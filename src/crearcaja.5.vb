@@ -23,7 +23,7 @@ Partial Public Class crearcaja
         Me.imagen2k.Image = nothing5
         Me.imagen4k.Image = nothing6
         Me.imagen8k.Image = nothing7
-        Me.imagen16k.Image = nothing1
+        Me.imagen16k.Image = New Bitmap(ima)
         For i = 0 To 35
             For j = 0 To 6
                 niv1(j, i) = 0
@@ -219,6 +219,7 @@ Partial Public Class crearcaja
             ' and "&" puts "&" at index 6, giving Substring(0, 4) = "Caja". A name containing "&"
             ' after its first character is cut there.
             Me.cajanombre.Text = prelabo.Substring(0, prelabo.IndexOf("&", 1) - 2)
+            leo = prelabo.IndexOf("&", 1) + 1
             Dim ac As Integer
             For fila = 0 To 6
                 For columna = 0 To 35
