@@ -36,6 +36,11 @@ Public Class crossover
         ' dB per octave, 6 per order.
         obvobex.pendiente = 6 * cant
 
+        obvobex.fdecorterealsuperior = (2 ^ (obvobex.atenuacionpuntodecorte / obvobex.pendiente)) * obvobex.fdecorte
+        obvobex.fdecorterealinferior = (obvobex.fdecorte) / (2 ^ (obvobex.atenuacionpuntodecorte / obvobex.pendiente))
+
+        obvobex.variacion_respuesta_frecuencia()
+
     End Sub
 
     Private Sub crossover_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
