@@ -58,7 +58,7 @@ Public Class figura2d
         Dim mp As New PointF
         ' mp starts at (0,0), so neither coordinate comes out negative. For example, vertices
         ' (-2,3) and (4,-1) give (4,3).
-        For i As Integer = 1 To numero_de_puntos
+        For i As Integer = 0 To numero_de_puntos
             If vertice(i).X > mp.X Then mp.X = vertice(i).X
             If vertice(i).Y > mp.Y Then mp.Y = vertice(i).Y
         Next i
