@@ -294,7 +294,11 @@ Public Class instalacion
             ' drawn rotated or skewed.
             grapha.DrawImage(salida2, trama_de_datos_real)
         Next
+        grapha.Dispose()
+        salida2.Dispose()
+        Dim anterior As Image = recipiente.Image
         recipiente.Image = salida
+        If anterior IsNot Nothing Then anterior.Dispose()
 
     End Sub
     Private Sub cambiodeangulo(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -391,10 +395,14 @@ Public Class instalacion
         ' Each call starts from the hidden backup images as fresh copies, so earlier labels and
         ' lines are not drawn over again.
         Dim original_rejilla_x = New Bitmap(barraxrespaldo.Image)
+        base_imagen_rejilla_x = barrax.Image
         barrax.Image = original_rejilla_x
+        If base_imagen_rejilla_x IsNot Nothing Then base_imagen_rejilla_x.Dispose()
+        Dim anterior_rejilla_y As Image = barray.Image
         base_imagen_rejilla_y = barrayrespaldo.Image
         Dim original_rejilla_y = New Bitmap(base_imagen_rejilla_y)
         barray.Image = original_rejilla_y
+        If anterior_rejilla_y IsNot Nothing Then anterior_rejilla_y.Dispose()
 
         original_rejilla_x_temporal = barrax.Image
         original_rejilla_y_temporal = barray.Image
@@ -444,6 +452,11 @@ Public Class instalacion
 
         grapha.DrawImage(original_rejilla_x_temporal, 0, 0)
         barrax.Image = original_rejilla_x_temporal
+
+        grapha.Dispose()
+        grapha2.Dispose()
+        lapiz.Dispose()
+        lafuente.Dispose()
 
 
 
