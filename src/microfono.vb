@@ -90,6 +90,10 @@ Public Class microfono
         punto1_circulo1.y -= desp_y
         punto1_circulo2.x += desp_x
         punto1_circulo2.y -= desp_y
+        punto2_circulo1.x += desp_x
+        punto2_circulo1.y -= desp_y
+        punto2_circulo2.x += desp_x
+        punto2_circulo2.y -= desp_y
     End Sub
     ''' <summary>
     ''' No return type is declared, so it returns Object and the Math calls convert it. 20 degrees
