@@ -107,10 +107,11 @@ Partial Public Class obvobex
                 ' borrar_superficie shifts later surfaces down one slot, so slot contents and the
                 ' count change while this loop runs.
                 Do
-                    If piso(i).p1.x > xapreta And piso(i).p1.x < xahora And piso(i).p2.x > xapreta And piso(i).p2.x < xahora And piso(i).p1.y < yapreta And piso(i).p1.y > yahora And piso(i).p2.y < yapreta And piso(i).p2.y > yahora Then
+                    If i <= numerodesuperficies AndAlso piso(i).p1.x > xapreta And piso(i).p1.x < xahora And piso(i).p2.x > xapreta And piso(i).p2.x < xahora And piso(i).p1.y < yapreta And piso(i).p1.y > yahora And piso(i).p2.y < yapreta And piso(i).p2.y > yahora Then
                         borrar_superficie(i)
+                    Else
+                        i += 1
                     End If
-                    i += 1
                 Loop Until i > 5
 
             End If
