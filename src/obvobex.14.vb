@@ -87,6 +87,9 @@ Partial Public Class obvobex
                 campo.DrawLine(lapizderejilla, i, PictureBox1.Height - 20, i, 0)
             Next
         End If
+        lapizdeeje.Dispose()
+        lapizderejilla.Dispose()
+        tipoletra.Dispose()
         ' Returns the same Graphics it received, so callers may chain or ignore the result.
         dibujaRejillas = campo
     End Function
@@ -123,6 +126,7 @@ Partial Public Class obvobex
 
             End If
         Next
+        tipoletra.Dispose()
         dibujaSubs = campo
     End Function
     Function dibujaMics(ByVal campo As Graphics)
@@ -199,6 +203,7 @@ Partial Public Class obvobex
             End If
 
         Next
+        tipoletra.Dispose()
         dibujaMics = campo
     End Function
     Function dibujaLineArray(ByVal campo As Graphics)
@@ -272,8 +277,14 @@ Partial Public Class obvobex
         campo = dibujaMics(campo)
 
         campo.DrawImage(memoria, 0, 0)
+        campo.Dispose()
+        lapizdeeje.Dispose()
+        lapizderejilla.Dispose()
+        tipoletra.Dispose()
 
+        Dim imagenanterior As Image = PictureBox1.Image
         PictureBox1.Image = memoria
+        imagenanterior.Dispose()
         ' The drawn lines, surfaces and listeners, and the measuring line, go on the shown image,
         ' over the rest, with the eraser's red on the item it would take.
         dibuja_lineas()
@@ -306,6 +317,7 @@ Partial Public Class obvobex
                 campo.DrawLine(lapiz, ordenada(audiencia(i).p1.X), absisa(audiencia(i).p1.Y), ordenada(audiencia(i).p2.X), absisa(audiencia(i).p2.Y))
             End If
         Next
+        lapiz.Dispose()
         dibujaAudiencias2 = campo
     End Function
 
