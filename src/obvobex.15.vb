@@ -264,6 +264,8 @@ Partial Public Class obvobex
 
         a0.DrawImage(board, 0, 0)
         PictureBox1.Image = board
+        lapiz.Dispose()
+        a0.Dispose()
     End Sub
     Public Sub dibuja_lineas()
         Dim board As Bitmap
@@ -337,6 +339,7 @@ Partial Public Class obvobex
         End If
         a0.DrawImage(board, 0, 0)
         PictureBox1.Image = board
+        a0.Dispose()
     End Sub
     Public Sub dibuja_rejilla_campo_sonoro()
         Dim board As Bitmap
