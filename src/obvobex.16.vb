@@ -117,6 +117,8 @@ Partial Public Class obvobex
         Next
 
         g.DrawImage(foto, 0, 0)
+        g.Dispose()
+        lapiz.Dispose()
         PictureBox1.Image = foto
 
         dibuja.numerodelineas.Text = numerodelineas
