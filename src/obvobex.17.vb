@@ -225,6 +225,10 @@ Partial Public Class obvobex
         barray_instalacion.Image = bmpY
         graficoX.DrawImage(bmpX, 0, 0)
         barrax_instalacion.Image = bmpX
+        graficoX.Dispose()
+        graficoY.Dispose()
+        lapiz.Dispose()
+        fuente.Dispose()
     End Sub
     Private Sub dibujaaltavocetes_instalacion()
         ' Starts from a fresh copy of the background on every call, so earlier boxes do not
@@ -246,6 +250,8 @@ Partial Public Class obvobex
             c_vertices(2).Y = parlant(i).p3.y
             graficos.DrawImage(cajadealtavoces, c_vertices)
         Next i
+        graficos.Dispose()
+        cajadealtavoces.Dispose()
         recipiente.Image = fondo
     End Sub
     Public Sub actualizaydibuja_instalacion()
@@ -303,6 +309,7 @@ Partial Public Class obvobex
             Next indice_speaker
         End If
         grafico.DrawImage(bmp, 0, 0)
+        grafico.Dispose()
         If lineArray.estado = True Then
             dibujar_line_array_INSTALACION()
         End If
@@ -381,6 +388,8 @@ Partial Public Class obvobex
         ' The slope is 6 per order, so orders 1 to 4 give 6, 12, 18 and 24. If no order button is
         ' checked, orden stays 0 and pendiente becomes 0.
         pendiente = 6 * orden
+        fdecorterealsuperior = (2 ^ (atenuacionpuntodecorte / pendiente)) * fdecorte
+        fdecorterealinferior = fdecorte / (2 ^ (atenuacionpuntodecorte / pendiente))
         variacion_respuesta_frecuencia()
     End Sub
     Private Sub cambiodefrecuenciadecorte_crossover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles frecorte.ValueChanged
