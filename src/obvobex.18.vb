@@ -190,6 +190,8 @@ Partial Public Class obvobex
         NewGraphics.FillRectangle(lapizparafondoygrilla, 0, 0, 600, 400)
         NewGraphics.DrawImage(imagen_temporal, 0, 0)
         bodega.borra.Image = imagen_temporal
+        NewGraphics.Dispose()
+        lapizparafondoygrilla.Dispose()
     End Sub
     Private Sub inviertecolores_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inviertecolores.CheckedChanged
         If inviertecolores.Checked Then
@@ -447,6 +449,8 @@ Partial Public Class obvobex
         End If
         NewGraphics.DrawImage(imagen_temporal, 0, 0)
         colores.Image = imagen_temporal
+        NewGraphics.Dispose()
+        miLapiz.Dispose()
     End Sub
 
     Public Sub actualizarcoordenadas_array()
