@@ -298,6 +298,7 @@ Partial Public Class obvobex
         g.DrawLine(lapiz_cuadradito_seleccion, ordenadaizquierda, abcisabajo, ordenadaderecha, abcisabajo)
 
         g.DrawImage(portada_, 0, 0)
+        g.Dispose()
 
         PictureBox1.Image = portada_
 
@@ -310,6 +311,7 @@ Partial Public Class obvobex
 
         portadaaux = PictureBox1.Image
         Dim bitmapa As New Bitmap(portadaaux)
+        bitmapa.Dispose()
 
         ' This is the displayed image itself, not the copy in bitmapa, so the grid is drawn in
         ' place.
