@@ -171,6 +171,7 @@ Partial Public Class obvobex
                         g.DrawLine(PN, CInt(x - 1), py1, CInt(x), CInt(py))
                     End If
 
+                    splsuma_real = 0.0
                     py1 = py
                     pos2 = 0.0#
                     pos1 = 0.0#
@@ -181,7 +182,13 @@ Partial Public Class obvobex
 
 
         g.DrawImage(bmp2, 0, 0)
+        Dim imagen_anterior As Image = RespFrecuencia.Image
         RespFrecuencia.Image = bmp2
+        If imagen_anterior IsNot Nothing Then imagen_anterior.Dispose()
+        g.Dispose()
+        PN.Dispose()
+        PN5.Dispose()
+        fonti.Dispose()
 
     End Sub
     ''' <summary>
@@ -532,8 +539,10 @@ Partial Public Class obvobex
             For I_speaker = 1 To lineArray.numero_de_speakers
                 ' Superposition: each source adds amplitude*(cos, sin) of its phase. Line array
                 ' elements count only while lineArray.estado is True.
-                SplTotalReal = SplTotalReal + (lineArray.speaker(I_speaker).amplitud * Cos(lineArray.speaker(I_speaker).angulodefase))
-                SplTotalImaginaria = SplTotalImaginaria + (lineArray.speaker(I_speaker).amplitud * Sin(lineArray.speaker(I_speaker).angulodefase))
+                If lineArray.speaker(I_speaker).estado = True Then
+                    SplTotalReal = SplTotalReal + (lineArray.speaker(I_speaker).amplitud * Cos(lineArray.speaker(I_speaker).angulodefase))
+                    SplTotalImaginaria = SplTotalImaginaria + (lineArray.speaker(I_speaker).amplitud * Sin(lineArray.speaker(I_speaker).angulodefase))
+                End If
             Next
 
             For I_subbajo = 1 To lineArray.numero_de_subbajos
@@ -731,6 +740,8 @@ Partial Public Class obvobex
                 verificadordecorte = False
             End If
         Next jjmic
+        g.Dispose()
+        PN1.Dispose()
     End Sub
 
 End Class
