@@ -256,7 +256,7 @@ Partial Public Class obvobex
         sb118a.reductor.reduccion(1, 17, 0) = -6.96702
         sb118a.reductor.reduccion(1, 18, 0) = -3.04562
         For p = 19 To 31
-            sb118a.reductor.reduccion(1, p, 0) = -43.04317
+            sb118a.reductor.reduccion(1, p, 0) = sb118a.reductor.reduccion(1, 18, 0)
         Next
 
     End Sub
