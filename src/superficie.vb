@@ -22,13 +22,13 @@ Public Class superficie
         m = (p1.y - p2.y) / (p1.x - p2.x)
         c = p2.y - m * p2.x
         largox = Math.Abs(p2.x - p1.x)
-        ' Steps go toward larger x from p1. For example, p1.x = 0 and p2.x = 23 give points at 0,
+        ' Steps go from p1 toward p2. For example, p1.x = 0 and p2.x = 23 give points at 0,
         ' 5, 10, 15 and 20, with punto_final at 23.
         numero_de_pasos = Math.Truncate(largox / ancho_de_division)
         For ea = 0 To numero_de_pasos
 
-            punto(ea).x = p1.x + ea * ancho_de_division
-            punto(ea).y = m * (p1.x + ea * ancho_de_division) + c + alto_del_publico
+            punto(ea).x = p1.x + ea * ancho_de_division * Math.Sign(p2.x - p1.x)
+            punto(ea).y = m * (p1.x + ea * ancho_de_division * Math.Sign(p2.x - p1.x)) + c + alto_del_publico
         Next
         punto_final.x = p2.x
         punto_final.y = p2.y + alto_del_publico
