@@ -212,9 +212,9 @@ Partial Public Class obvobex
         Dim numero_menosuno As Double, numerofrecuenciaUH As Double, BeLikeMore As Double
         Dim f_sup As Double, DBLike As Double, a As Double, z As Double, u As Double
 
-        ' f1 must be at least 20 Hz. Below that no branch matches, a and z stay 0, and every
-        ' division by (z - a) gives NaN or infinity.
-        If f1 >= 20 And f1 <= 25 Then
+        ' Below 20 Hz the first band is used and above 16000 Hz the last, so a and z always
+        ' differ.
+        If f1 <= 25 Then
             f_sup = 25
             DBLike = 20
             numerofrecuenciaUH = 1
