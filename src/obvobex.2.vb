@@ -211,6 +211,8 @@ Partial Public Class obvobex
     Dim colorescambiados(10) As Color
     Dim colornpscero As Color = Color.FromArgb(255, 0, 0, 45)
     Dim colorpotente As Color = Color.FromArgb(255, 80, 0, 0)
+    ' Set by calculaSplEn when the point lies within 0.5 of an active box; GENERADOR paints it black.
+    Dim distancias As Boolean
 
 
     Public cajaxx(10) As NumericUpDown

@@ -160,7 +160,7 @@ Partial Public Class obvobex
                     incremento = incremento + N
                     auxilia = 0
                     NPS = 0
-                    PRIM = False
+                    If distancias Then PRIM = True
                 Next
                 ' This is the mean over the 2 * fraccionamiento + 1 band frequencies. incremento
                 ' must be reset before the next point.

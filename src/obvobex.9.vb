@@ -205,7 +205,7 @@ Partial Public Class obvobex
         Dim SplTotalImaginaria As Double
         Dim splsuma As Double
         Dim angulo_temp_i, angulo_temp_i1 As Double
-        Dim distancias As Boolean
+        distancias = False
 
         Dim bf As Integer
 
