@@ -109,6 +109,9 @@ Partial Public Class obvobex
         aa.FillRectangle(Brushes.White, 0, 0, PictureBox1.Width(), PictureBox1.Height())
         aa.DrawImage(board, 0, 0)
         PictureBox1.Image = board
+        aa.Dispose()
+        rellenar.Dispose()
+        rellenar1.Dispose()
     End Sub
     Public Sub borrar_instalacion()
         Dim imagenfuente As Image
@@ -429,6 +432,7 @@ Partial Public Class obvobex
 
         a0.DrawImage(board, 0, 0)
         PictureBox1.Image = board
+        a0.Dispose()
     End Sub
 #End Region
 

@@ -202,6 +202,8 @@ Partial Public Class obvobex
             Next
         Next fila
         f.DrawImage(biggestbmp, 0, 0)
+        f.Dispose()
+        pen1.Dispose()
         PictureBox1.Image = (biggestbmp)
         ' The grid and the array are drawn after the map, since the map fills over them.
         If grilladibujada = True Then
