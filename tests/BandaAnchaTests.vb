@@ -27,4 +27,16 @@ Public Class BandaAnchaTests
                Assert.False(Iguales(ancha1000, cero1000))
            End Sub)
     End Sub
+
+    <Fact>
+    Public Sub A_20_Hz_las_bandas_por_debajo_de_20_Hz_dan_el_nivel_de_la_banda_mas_baja()
+        En(Sub(f)
+               Mapa(f, "0", 20)
+               Dim centro = ColorEn(f, 63, 8.3).ToArgb()
+               Mapa(f, "1/3 Oct.", 20)
+               Dim tercio = ColorEn(f, 63, 8.3).ToArgb()
+               Mapa(f, "0", 1000)
+               Assert.Equal(centro, tercio)
+           End Sub)
+    End Sub
 End Class

@@ -144,10 +144,16 @@ Public Class DibujoTests
                f.ingresalinea.PerformClick()
                f.x1_superficie.Value = 25 : f.y1_superficie.Value = 14 : f.x2_superficie.Value = 35 : f.y2_superficie.Value = 14
                f.Button3.PerformClick()
+               ' A second surface inside the box and a third outside it.
+               f.y1_superficie.Value = 16 : f.y2_superficie.Value = 16
+               f.Button3.PerformClick()
+               f.y1_superficie.Value = 4 : f.y2_superficie.Value = 4
+               f.Button3.PerformClick()
                f.dibujahumano.PerformClick()
                Arrastra(f, 32, 8, 32, 8)
                Assert.Equal(negro, ColorEn(f, 32, 12).ToArgb())
                Assert.Equal(negro, ColorEn(f, 32, 14).ToArgb())
+               Assert.Equal(negro, ColorEn(f, 32, 16).ToArgb())
                Assert.Equal(negro, ColorEn(f, 32, 9.2).ToArgb())
                f.borrar.PerformClick()
                ' From top left to bottom right, around the three.
@@ -155,6 +161,8 @@ Public Class DibujoTests
                f.borrar.PerformClick()
                Assert.Equal(blanco, ColorEn(f, 32, 12).ToArgb())
                Assert.Equal(blanco, ColorEn(f, 32, 14).ToArgb())
+               Assert.Equal(blanco, ColorEn(f, 32, 16).ToArgb())
+               Assert.Equal(negro, ColorEn(f, 32, 4).ToArgb())
                Assert.Equal(blanco, ColorEn(f, 32, 9.2).ToArgb())
                Limpia(f)
            End Sub)

@@ -21,6 +21,18 @@ Public Class DisenoTests
                Dim orden2 = Pixeles(f.respfrecuencia.Image)
                f.frecorte.Value = 150
                Dim frecuencia150 = Pixeles(f.respfrecuencia.Image)
+               f.frecorte.Value = 110
+               Dim orden2y110 = Pixeles(f.respfrecuencia.Image)
+               ' Mic 2 on the spot of mic 1 covers its curve.
+               f.mx2.Value = 20
+               f.my2.Value = 1.5D
+               f.check_mic2.Checked = True
+               Dim dos = Pixeles(f.respfrecuencia.Image)
+               f.check_mic1.Checked = False
+               Dim solo2 = Pixeles(f.respfrecuencia.Image)
+               f.check_mic2.Checked = False
+               f.mx2.Value = 0
+               f.my2.Value = 0
 
                f.linkwitz.Checked = True
                f.orden4.Checked = True
@@ -32,6 +44,9 @@ Public Class DisenoTests
                Assert.NotEqual(linkwitz, butterworth)
                Assert.NotEqual(butterworth, orden2)
                Assert.NotEqual(orden2, frecuencia150)
+               ' The order change has already moved the corner frequencies with the slope.
+               Assert.Equal(orden2, orden2y110)
+               Assert.Equal(solo2, dos)
            End Sub)
     End Sub
 

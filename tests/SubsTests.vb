@@ -27,6 +27,8 @@ Public Class SubsTests
 
                    f.botongenerar.PerformClick()
                    Assert.NotEqual(sinSub, ColorEn(f, 22, 4).ToArgb())
+                   ' Within half a metre of the sub the map is black.
+                   Assert.Equal(Color.Black.ToArgb(), ColorEn(f, 20.3, 2.2).ToArgb())
                Finally
                    f.cajafrecuencia.Value = 1000
                    f.tabprincipal.SelectedTab = f.TabPage3
