@@ -4,7 +4,7 @@ Imports System.Linq
 Imports System.Runtime.InteropServices
 Imports WindowsApplication1
 
-''' <summary>Issue 7: the settings file (language, unit) is written on closing and applied at start.</summary>
+''' <summary>The settings file (language, unit) is written on closing and applied at start.</summary>
 Public Class AjustesTests
     ' Relative on Linux: the folder "C:" inside the working directory.
     Private Const ajustes As String = "C:/Elipsis_audio/settings3"

@@ -1,6 +1,6 @@
 Imports WindowsApplication1
 
-''' <summary>Issue 12: the Line Array tab's bumper angle and box angles bend the array that is drawn and the field "Generar" computes.</summary>
+''' <summary>The Line Array tab's bumper angle and box angles bend the array that is drawn and the field "Generar" computes.</summary>
 Public Class AngulosTests
 
     ''' <summary>The field computed by "Generar", sampled each metre away from the array.</summary>

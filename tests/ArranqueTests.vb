@@ -1,4 +1,4 @@
-''' <summary>Issue 2: the program starts with its defaults drawn, and "Generar" colours the field.</summary>
+''' <summary>The program starts with its defaults drawn, and "Generar" colours the field.</summary>
 Public Class ArranqueTests
 
     <Fact>

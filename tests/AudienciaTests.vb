@@ -1,6 +1,6 @@
 Imports WindowsApplication1
 
-''' <summary>Issue 3: the rows of the Audiences tab edit the audience lines on the field.</summary>
+''' <summary>The rows of the Audiences tab edit the audience lines on the field.</summary>
 Public Class AudienciaTests
 
     ''' <summary>Puts the program's default audience back (row 1 on at 10,0 to 50,3, others off).</summary>
@@ -61,7 +61,7 @@ Public Class AudienciaTests
 
     <Fact>
     Public Sub Abrir_un_proyecto_muestra_sus_audiencias_en_las_filas()
-        Dim ruta = IO.Path.Combine(IO.Path.GetTempPath(), "audiencias_issue3.txt")
+        Dim ruta = IO.Path.Combine(IO.Path.GetTempPath(), "audiencias_del_proyecto.txt")
         En(Sub(f)
                Dim proyectoAntes = f.proyecto
                Try

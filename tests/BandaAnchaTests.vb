@@ -1,4 +1,4 @@
-''' <summary>Issue 6: "Generar" with the bandwidth "Wideband" uses the wide-band frequency set.</summary>
+''' <summary>"Generar" over a bandwidth: "Wideband" uses the wide-band frequency set, and bands below 20 Hz take the lowest third octave.</summary>
 Public Class BandaAnchaTests
 
     Private Shared Function Mapa(ByVal f As WindowsApplication1.obvobex, ByVal banda As String, ByVal frecuencia As Integer) As Bitmap

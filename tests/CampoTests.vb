@@ -1,7 +1,7 @@
 Imports WindowsApplication1
 
 ''' <summary>
-''' Issue 12: over the field, the keys place subs, mics and the line array at the pointer and zoom,
+''' Over the field, the keys place subs, mics and the line array at the pointer and zoom,
 ''' the wheel zooms, a drag pans the view, and the readouts follow the pointer.
 ''' </summary>
 Public Class CampoTests

@@ -1,7 +1,7 @@
 Imports WindowsApplication1
 
 ''' <summary>
-''' Issue 4: the drawing tools of the Audiences tab leave their lines, listeners, surfaces and
+''' The drawing tools of the Audiences tab leave their lines, listeners, surfaces and
 ''' measuring line on the field, and the eraser takes them away.
 ''' </summary>
 Public Class DibujoTests

@@ -1,4 +1,4 @@
-''' <summary>Issue 8: the designer parts of the main window (crossover, drawing tools, x, installation view).</summary>
+''' <summary>The designer parts of the main window (crossover, drawing tools, x, installation view).</summary>
 Public Class DisenoTests
 
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports WindowsApplication1
 
-''' <summary>Issue 5: project files, through the toolbar buttons New (Button22), Open (Button21) and Save (Button19).</summary>
+''' <summary>Project files, through the toolbar buttons New (Button22), Open (Button21) and Save (Button19).</summary>
 Public Class ProyectoTests
     Implements IDisposable
 
@@ -119,7 +119,7 @@ Public Class ProyectoTests
            End Sub)
     End Sub
 
-    ''' <summary>Issue 11: Save goes by the project's own file, which New forgets and Open records.</summary>
+    ''' <summary>Save goes by the project's own file, which New forgets and Open records.</summary>
     <Fact>
     Public Sub Guardar_tras_Nuevo_pide_un_nombre_y_tras_Abrir_reescribe_el_archivo_abierto()
         Dim ruta = RutaNueva()

@@ -1,6 +1,6 @@
 Imports WindowsApplication1
 
-''' <summary>Issue 12: a row of the Subs tab places, moves and turns its sub, and "Generar" computes the field with it.</summary>
+''' <summary>A row of the Subs tab places, moves and turns its sub, and "Generar" computes the field with it.</summary>
 Public Class SubsTests
 
     <Fact>
