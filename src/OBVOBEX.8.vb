@@ -100,7 +100,7 @@ Partial Public Class obvobex
         Dim frecuencia_banda() As Single
         Dim auxlimiteinferior, auxlimitesuperior, auxsub, auxsub1, auxsub2, auxsub3, freq As Double
         Dim respuestamagnitud1, respuestamagnitud2 As Double
-        Dim frec_sup_OBVOBEX, frec_inf_OBVOBEX, SevSE_OBVOBEX As Integer
+        Dim frec_sup_OBVOBEX, frec_inf_OBVOBEX, banda_OBVOBEX As Integer
 
         frecuencia_entera = frecuencia_real
 
@@ -212,166 +212,166 @@ Partial Public Class obvobex
                         '1/3 de Octava, 20,34 - 24,59...
                         frec_sup_OBVOBEX = 25
                         frec_inf_OBVOBEX = 20
-                        SevSE_OBVOBEX = 1
+                        banda_OBVOBEX = 1
                     ElseIf (frecuencia_real > 25 And frecuencia_real <= 31) Then
                         '1/3 de Octava, 24,59 - 31,01
                         frec_sup_OBVOBEX = 31
                         frec_inf_OBVOBEX = 25
-                        SevSE_OBVOBEX = 2
+                        banda_OBVOBEX = 2
                     ElseIf (frecuencia_real > 31 And frecuencia_real <= 40) Then
                         '1/3 de Octava, 31,08 - 39,12
                         frec_sup_OBVOBEX = 40
                         frec_inf_OBVOBEX = 31
-                        SevSE_OBVOBEX = 3
+                        banda_OBVOBEX = 3
                     ElseIf (frecuencia_real > 40 And frecuencia_real <= 50) Then
                         '1/3 de Octava, 39,12 - 49,26
                         frec_sup_OBVOBEX = 50
                         frec_inf_OBVOBEX = 40
-                        SevSE_OBVOBEX = 4
+                        banda_OBVOBEX = 4
 
                     ElseIf (frecuencia_real > 50 And frecuencia_real <= 63) Then
                         '1/3 de Octava, 49,26 - 62,02
                         frec_sup_OBVOBEX = 63
                         frec_inf_OBVOBEX = 50
-                        SevSE_OBVOBEX = 5
+                        banda_OBVOBEX = 5
 
                     ElseIf (frecuencia_real > 63 And frecuencia_real <= 80) Then
                         '1/3 de Octava, 62,02 - 78,12 
                         frec_sup_OBVOBEX = 80
                         frec_inf_OBVOBEX = 63
-                        SevSE_OBVOBEX = 6
+                        banda_OBVOBEX = 6
 
                     ElseIf (frecuencia_real > 80 And frecuencia_real <= 100) Then
                         '1/3 de Octava, 78,12 - 98,42
                         frec_sup_OBVOBEX = 100
                         frec_inf_OBVOBEX = 80
-                        SevSE_OBVOBEX = 7
+                        banda_OBVOBEX = 7
 
                     ElseIf (frecuencia_real > 100 And frecuencia_real <= 125) Then
                         '1/3 de Octava, 98,42 - 124,03 
                         frec_sup_OBVOBEX = 125
                         frec_inf_OBVOBEX = 100
-                        SevSE_OBVOBEX = 8
+                        banda_OBVOBEX = 8
 
                     ElseIf (frecuencia_real > 125 And frecuencia_real <= 160) Then
                         '1/3 de Octava, 124,03 - 156,25 
                         frec_sup_OBVOBEX = 160
                         frec_inf_OBVOBEX = 125
-                        SevSE_OBVOBEX = 9
+                        banda_OBVOBEX = 9
 
                     ElseIf (frecuencia_real > 160 And frecuencia_real <= 200) Then
                         '1/3 de Octava:
                         frec_sup_OBVOBEX = 200
                         frec_inf_OBVOBEX = 160
-                        SevSE_OBVOBEX = 10
+                        banda_OBVOBEX = 10
 
                     ElseIf (frecuencia_real > 200 And frecuencia_real <= 250) Then
                         '1/3 de Octava:
                         frec_sup_OBVOBEX = 250
                         frec_inf_OBVOBEX = 200
-                        SevSE_OBVOBEX = 11
+                        banda_OBVOBEX = 11
 
                     ElseIf (frecuencia_real > 250 And frecuencia_real <= 315) Then
                         '1/3 de Octava:
                         frec_sup_OBVOBEX = 315
                         frec_inf_OBVOBEX = 250
-                        SevSE_OBVOBEX = 12
+                        banda_OBVOBEX = 12
 
                     ElseIf (frecuencia_real > 315 And frecuencia_real <= 400) Then
                         '1/3 Octava:
                         frec_sup_OBVOBEX = 400
                         frec_inf_OBVOBEX = 315
-                        SevSE_OBVOBEX = 13
+                        banda_OBVOBEX = 13
                     ElseIf (frecuencia_real > 400 And frecuencia_real <= 500) Then
                         '1/3 Octava:
                         frec_sup_OBVOBEX = 500
                         frec_inf_OBVOBEX = 400
-                        SevSE_OBVOBEX = 14
+                        banda_OBVOBEX = 14
                     ElseIf (frecuencia_real > 500 And frecuencia_real <= 630) Then
                         '1/3 de Octava:
                         frec_sup_OBVOBEX = 630
                         frec_inf_OBVOBEX = 500
-                        SevSE_OBVOBEX = 15
+                        banda_OBVOBEX = 15
                     ElseIf (frecuencia_real > 630 And frecuencia_real <= 800) Then
                         '1/3 de Octava:
                         frec_sup_OBVOBEX = 800
                         frec_inf_OBVOBEX = 630
-                        SevSE_OBVOBEX = 16
+                        banda_OBVOBEX = 16
                     ElseIf (frecuencia_real > 800 And frecuencia_real <= 1000) Then
                         '1/3 de Octava:
                         frec_sup_OBVOBEX = 1000
                         frec_inf_OBVOBEX = 800
-                        SevSE_OBVOBEX = 17
+                        banda_OBVOBEX = 17
                     ElseIf (frecuencia_real > 1000 And frecuencia_real <= 1250) Then
                         '1/3 de Octava:
                         frec_sup_OBVOBEX = 1250
                         frec_inf_OBVOBEX = 1000
-                        SevSE_OBVOBEX = 18
+                        banda_OBVOBEX = 18
                     ElseIf (frecuencia_real > 1250 And frecuencia_real <= 1600) Then
                         '1/3 de Octava:
                         frec_sup_OBVOBEX = 1600
                         frec_inf_OBVOBEX = 1250
-                        SevSE_OBVOBEX = 19
+                        banda_OBVOBEX = 19
                     ElseIf (frecuencia_real > 1600 And frecuencia_real <= 2000) Then
                         '1/3 de Octava:
                         frec_sup_OBVOBEX = 2000
                         frec_inf_OBVOBEX = 1600
-                        SevSE_OBVOBEX = 20
+                        banda_OBVOBEX = 20
                     ElseIf (frecuencia_real > 2000 And frecuencia_real <= 2500) Then
                         '1/3 de Octava, 2000,27 - 2519,84 
                         frec_sup_OBVOBEX = 2500
                         frec_inf_OBVOBEX = 2000
-                        SevSE_OBVOBEX = 21
+                        banda_OBVOBEX = 21
                     ElseIf (frecuencia_real > 2500 And frecuencia_real <= 3150) Then
                         '1/3 de Octava, 2519,84 - 3174,80
                         frec_sup_OBVOBEX = 3150
                         frec_inf_OBVOBEX = 2500
-                        SevSE_OBVOBEX = 22
+                        banda_OBVOBEX = 22
                     ElseIf (frecuencia_real > 3150 And frecuencia_real <= 4000) Then
                         '1/3 de Octava, 3174,80 - 4038,54
                         frec_sup_OBVOBEX = 4000
                         frec_inf_OBVOBEX = 3150
-                        SevSE_OBVOBEX = 23
+                        banda_OBVOBEX = 23
                     ElseIf (frecuencia_real > 4000 And frecuencia_real <= 5000) Then
                         '1/3 de Octava, 4000 - 5004,31
                         frec_sup_OBVOBEX = 5000
                         frec_inf_OBVOBEX = 4000
-                        SevSE_OBVOBEX = 24
+                        banda_OBVOBEX = 24
                     ElseIf (frecuencia_real > 5000 And frecuencia_real <= 6300) Then
                         '1/3 de Octava, 5004,31 - 6350,40
                         frec_sup_OBVOBEX = 6300
                         frec_inf_OBVOBEX = 5000
-                        SevSE_OBVOBEX = 25
+                        banda_OBVOBEX = 25
                     ElseIf (frecuencia_real > 6300 And frecuencia_real <= 8000) Then
                         '1/3 de Octava, 6350,40 - 8076,99
                         frec_sup_OBVOBEX = 8000
                         frec_inf_OBVOBEX = 6300
-                        SevSE_OBVOBEX = 26
+                        banda_OBVOBEX = 26
                     ElseIf (frecuencia_real > 8000 And frecuencia_real <= 10000) Then
                         '1/3 de Octava, 8000 - 10079,19
                         frec_sup_OBVOBEX = 10000
                         frec_inf_OBVOBEX = 8000
-                        SevSE_OBVOBEX = 27
+                        banda_OBVOBEX = 27
                     ElseIf (frecuencia_real > 10000 And frecuencia_real <= 12500) Then
                         '1/3 de Octava, 10079,19 - 12601,58
                         frec_sup_OBVOBEX = 12500
                         frec_inf_OBVOBEX = 10000
-                        SevSE_OBVOBEX = 28
+                        banda_OBVOBEX = 28
                     ElseIf (frecuencia_real > 12500 And frecuencia_real <= 16000) Then
                         '1/3 de Octava, 12675,76 - 15976,08
                         frec_sup_OBVOBEX = 16000
                         frec_inf_OBVOBEX = 12500
-                        SevSE_OBVOBEX = 29
+                        banda_OBVOBEX = 29
                     ElseIf (frecuencia_real > 16000) Then
                         '1/3 de Octava, 16151,98 - 20299,09
                         frec_sup_OBVOBEX = 20000
                         frec_inf_OBVOBEX = 16000
-                        SevSE_OBVOBEX = 30
+                        banda_OBVOBEX = 30
                     End If
                     ' The names are crossed: inf_central is the index of the upper edge and is
                     ' weighted by the distance from the lower edge.
-                    sup_central = SevSE_OBVOBEX
-                    inf_central = SevSE_OBVOBEX + 1
+                    sup_central = banda_OBVOBEX
+                    inf_central = banda_OBVOBEX + 1
                     respuestamagnitud2 = frec_inf_OBVOBEX
                     respuestamagnitud1 = frec_sup_OBVOBEX
                     freq = frecuencia_real
@@ -430,11 +430,11 @@ Partial Public Class obvobex
                         If frecuencia_real > frecuenciaISO(t) And frecuencia_real <= frecuenciaISO(t + 1) Then
                             frec_sup_OBVOBEX = frecuenciaISO(t + 1)
                             frec_inf_OBVOBEX = frecuenciaISO(t)
-                            SevSE_OBVOBEX = t
+                            banda_OBVOBEX = t
                         End If
                     Next t
-                    sup_central = SevSE_OBVOBEX
-                    inf_central = SevSE_OBVOBEX + 1
+                    sup_central = banda_OBVOBEX
+                    inf_central = banda_OBVOBEX + 1
                     respuestamagnitud2 = frec_inf_OBVOBEX
                     respuestamagnitud1 = frec_sup_OBVOBEX
                     freq = frecuencia_real
@@ -487,10 +487,10 @@ Partial Public Class obvobex
 
                         'CALCULO DEL PATRON POLAR:
 
-                        auxsub2 = lineArray.model.patron(SevSE_OBVOBEX, lineArray.speaker(chanel).indicepolar)
-                        auxsub1 = lineArray.model.patron(SevSE_OBVOBEX + 1, lineArray.speaker(chanel).indicepolar)
-                        auxsub = lineArray.model.patron(SevSE_OBVOBEX, lineArray.speaker(chanel).indicepolar + 1)
-                        auxsub3 = lineArray.model.patron(SevSE_OBVOBEX + 1, lineArray.speaker(chanel).indicepolar + 1)
+                        auxsub2 = lineArray.model.patron(banda_OBVOBEX, lineArray.speaker(chanel).indicepolar)
+                        auxsub1 = lineArray.model.patron(banda_OBVOBEX + 1, lineArray.speaker(chanel).indicepolar)
+                        auxsub = lineArray.model.patron(banda_OBVOBEX, lineArray.speaker(chanel).indicepolar + 1)
+                        auxsub3 = lineArray.model.patron(banda_OBVOBEX + 1, lineArray.speaker(chanel).indicepolar + 1)
 
 
                         ' The frequency blend is taken inside each polar column and then weighted

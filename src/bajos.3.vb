@@ -139,7 +139,7 @@ Partial Public Class bajos
         obvobex.controlBajosY(cual).Value = obvobex.subbajo(cual).imagen.ubicacion.Y
         obvobex.controles_deshabilitados = False
     End Sub
-    Public Sub madness()
+    Public Sub dibuja_linea_de_prueba()
 
         Dim bmp As Bitmap = obvobex.PictureBox1.Image
         Dim g As Graphics = Graphics.FromImage(bmp)

@@ -110,7 +110,7 @@ Partial Public Class obvobex
         Dim splsuma_real_final As Double
         Dim punto_actual As PointF
 
-        Dim arcoso As Integer
+        Dim ciclos_extras As Integer
 
         PN.Width = 3
 
@@ -131,10 +131,10 @@ Partial Public Class obvobex
                     arreglo_mic(6) = arreglo_mic(0) / SeparacionRejillaVertical ^ 3
                     arreglo_mic(7) = arreglo_mic(0) * SeparacionRejillaVertical ^ 4
                     arreglo_mic(8) = arreglo_mic(0) / SeparacionRejillaVertical ^ 4
-                    ' arcoso is never assigned here, so it is 0 and this runs once for
-                    ' arreglo_mic(0). Raising it averages arreglo_mic(0..2*arcoso), so arcoso must
+                    ' ciclos_extras is never assigned here, so it is 0 and this runs once for
+                    ' arreglo_mic(0). Raising it averages arreglo_mic(0..2*ciclos_extras), so it must
                     ' stay at 4 or below.
-                    For indice_ciclos_extras = 0 To 2 * arcoso
+                    For indice_ciclos_extras = 0 To 2 * ciclos_extras
                         'Calculo del campo por cada punto de las frecuencias dadas por arreglo_mic()
                         f1 = arreglo_mic(indice_ciclos_extras)
 
@@ -151,7 +151,7 @@ Partial Public Class obvobex
                     If f1 < 16000 = True Then
 
                         'Calculo del SPL Total (Sumatoria en promedio)
-                        splsuma_real = splsuma_real / (2 * arcoso + 1)
+                        splsuma_real = splsuma_real / (2 * ciclos_extras + 1)
                         If c1 <= 0.0 Then
                             splsuma_real_final = 0.0#
                         Else
@@ -209,151 +209,151 @@ Partial Public Class obvobex
 
         Dim bf As Integer
 
-        Dim numero_menosuno As Double, numerofrecuenciaUH As Double, BeLikeMore As Double
-        Dim f_sup As Double, DBLike As Double, a As Double, z As Double, u As Double
+        Dim numero_menosuno As Double, numero_de_banda As Double, numero_masuno As Double
+        Dim f_sup As Double, f_inf As Double, a As Double, z As Double, u As Double
 
         ' Below 20 Hz the first band is used and above 16000 Hz the last, so a and z always
         ' differ.
         If f1 <= 25 Then
             f_sup = 25
-            DBLike = 20
-            numerofrecuenciaUH = 1
+            f_inf = 20
+            numero_de_banda = 1
         ElseIf f1 > 25 And f1 <= 31 Then
             f_sup = 31
-            DBLike = 25
-            numerofrecuenciaUH = 2
+            f_inf = 25
+            numero_de_banda = 2
         ElseIf f1 > 31 And f1 <= 40 Then
             f_sup = 40
-            DBLike = 31
-            numerofrecuenciaUH = 3
+            f_inf = 31
+            numero_de_banda = 3
         ElseIf f1 > 40 And f1 <= 50 Then
             f_sup = 50
-            DBLike = 40
-            numerofrecuenciaUH = 4
+            f_inf = 40
+            numero_de_banda = 4
         ElseIf f1 > 50 And f1 <= 63 Then
             f_sup = 63
-            DBLike = 50
-            numerofrecuenciaUH = 5
+            f_inf = 50
+            numero_de_banda = 5
         ElseIf f1 > 63 And f1 <= 80 Then
             f_sup = 80
-            DBLike = 63
-            numerofrecuenciaUH = 6
+            f_inf = 63
+            numero_de_banda = 6
         ElseIf f1 > 80 And f1 <= 100 Then
             f_sup = 100
-            DBLike = 80
-            numerofrecuenciaUH = 7
+            f_inf = 80
+            numero_de_banda = 7
         ElseIf f1 > 100 And f1 <= 125 Then
             f_sup = 125
-            DBLike = 100
-            numerofrecuenciaUH = 8
+            f_inf = 100
+            numero_de_banda = 8
         ElseIf f1 > 125 And f1 <= 160 Then
             f_sup = 160
-            DBLike = 125
-            numerofrecuenciaUH = 9
+            f_inf = 125
+            numero_de_banda = 9
         ElseIf f1 > 160 And f1 <= 200 Then
             f_sup = 200
-            DBLike = 160
-            numerofrecuenciaUH = 10
+            f_inf = 160
+            numero_de_banda = 10
         ElseIf f1 > 200 And f1 <= 250 Then
             f_sup = 250
-            DBLike = 200
-            numerofrecuenciaUH = 11
+            f_inf = 200
+            numero_de_banda = 11
         ElseIf f1 > 250 And f1 <= 315 Then
             f_sup = 315
-            DBLike = 250
-            numerofrecuenciaUH = 12
+            f_inf = 250
+            numero_de_banda = 12
         ElseIf f1 > 315 And f1 <= 400 Then
             f_sup = 400
-            DBLike = 315
-            numerofrecuenciaUH = 13
+            f_inf = 315
+            numero_de_banda = 13
         ElseIf f1 > 400 And f1 <= 500 Then
             f_sup = 500
-            DBLike = 400
-            numerofrecuenciaUH = 14
+            f_inf = 400
+            numero_de_banda = 14
         ElseIf f1 > 500 And f1 <= 630 Then
             f_sup = 630
-            DBLike = 500
-            numerofrecuenciaUH = 15
+            f_inf = 500
+            numero_de_banda = 15
         ElseIf f1 > 630 And f1 <= 800 Then
             f_sup = 800
-            DBLike = 630
-            numerofrecuenciaUH = 16
+            f_inf = 630
+            numero_de_banda = 16
         ElseIf f1 > 800 And f1 <= 1000 Then
             f_sup = 1000
-            DBLike = 800
-            numerofrecuenciaUH = 17
+            f_inf = 800
+            numero_de_banda = 17
         ElseIf f1 > 1000 And f1 <= 1250 Then
             f_sup = 1250
-            DBLike = 1000
-            numerofrecuenciaUH = 18
+            f_inf = 1000
+            numero_de_banda = 18
         ElseIf f1 > 1250 And f1 <= 1600 Then
             f_sup = 1600
-            DBLike = 1250
-            numerofrecuenciaUH = 19
+            f_inf = 1250
+            numero_de_banda = 19
         ElseIf f1 > 1600 And f1 <= 2000 Then
             f_sup = 2000
-            DBLike = 1600
-            numerofrecuenciaUH = 20
+            f_inf = 1600
+            numero_de_banda = 20
         ElseIf f1 > 2000 And f1 <= 2500 Then
             f_sup = 2500
-            DBLike = 2000
-            numerofrecuenciaUH = 21
+            f_inf = 2000
+            numero_de_banda = 21
         ElseIf f1 > 2500 And f1 <= 3150 Then
             f_sup = 3150
-            DBLike = 2500
-            numerofrecuenciaUH = 22
+            f_inf = 2500
+            numero_de_banda = 22
         ElseIf f1 > 3150 And f1 <= 4000 Then
             f_sup = 4000
-            DBLike = 3150
-            numerofrecuenciaUH = 23
+            f_inf = 3150
+            numero_de_banda = 23
         ElseIf f1 > 4000 And f1 <= 5000 Then
             f_sup = 5000
-            DBLike = 4000
-            numerofrecuenciaUH = 24
+            f_inf = 4000
+            numero_de_banda = 24
         ElseIf f1 > 5000 And f1 <= 6300 Then
             f_sup = 6300
-            DBLike = 5000
-            numerofrecuenciaUH = 25
+            f_inf = 5000
+            numero_de_banda = 25
         ElseIf f1 > 6300 And f1 <= 8000 Then
             f_sup = 8000
-            DBLike = 6300
-            numerofrecuenciaUH = 26
+            f_inf = 6300
+            numero_de_banda = 26
         ElseIf f1 > 8000 And f1 <= 10000 Then
             f_sup = 10000
-            DBLike = 8000
-            numerofrecuenciaUH = 27
+            f_inf = 8000
+            numero_de_banda = 27
         ElseIf f1 > 10000 And f1 <= 12500 Then
             f_sup = 12500
-            DBLike = 10000
-            numerofrecuenciaUH = 28
+            f_inf = 10000
+            numero_de_banda = 28
         ElseIf f1 > 12500 And f1 <= 16000 Then
             f_sup = 16000
-            DBLike = 12500
-            numerofrecuenciaUH = 29
+            f_inf = 12500
+            numero_de_banda = 29
         ElseIf f1 > 16000 Then
             f_sup = 20000
-            DBLike = 16000
-            numerofrecuenciaUH = 30
+            f_inf = 16000
+            numero_de_banda = 30
         End If
 
-        numero_menosuno = numerofrecuenciaUH
-        BeLikeMore = numerofrecuenciaUH + 1
-        a = DBLike
+        numero_menosuno = numero_de_banda
+        numero_masuno = numero_de_banda + 1
+        a = f_inf
         z = f_sup
         u = f1
 
         For I_subbajo = 1 To numeromaximodesubbajos
             ' Linear interpolation between the band edges. Example: f1 = 90, a = 80, z = 100,
             ' respuesta(7) = -2, respuesta(8) = -4 gives (10*-4 + 10*-2)/20 = -3 dB.
-            subbajo(I_subbajo).reduccion_frecuencia = ((u - a) * subbajo(I_subbajo).model.respuesta(BeLikeMore) + (z - u) * subbajo(I_subbajo).model.respuesta(numero_menosuno)) / (z - a)
+            subbajo(I_subbajo).reduccion_frecuencia = ((u - a) * subbajo(I_subbajo).model.respuesta(numero_masuno) + (z - u) * subbajo(I_subbajo).model.respuesta(numero_menosuno)) / (z - a)
         Next
 
         For I_speaker = 1 To lineArray.numero_de_speakers
-            lineArray.speaker(I_speaker).reduccion_frecuencia = ((u - a) * lineArray.model.respuesta(BeLikeMore) + (z - u) * lineArray.model.respuesta(numero_menosuno)) / (z - a)
+            lineArray.speaker(I_speaker).reduccion_frecuencia = ((u - a) * lineArray.model.respuesta(numero_masuno) + (z - u) * lineArray.model.respuesta(numero_menosuno)) / (z - a)
         Next
 
         For I_subbajo = 1 To lineArray.numero_de_subbajos
-            lineArray.subbajo(I_subbajo).reduccion_frecuencia = ((u - a) * lineArray.modelSub.respuesta(BeLikeMore) + (z - u) * lineArray.modelSub.respuesta(numero_menosuno)) / (z - a)
+            lineArray.subbajo(I_subbajo).reduccion_frecuencia = ((u - a) * lineArray.modelSub.respuesta(numero_masuno) + (z - u) * lineArray.modelSub.respuesta(numero_menosuno)) / (z - a)
         Next
 
         'Calcular la distancia de cada fuente al punto
@@ -380,16 +380,16 @@ Partial Public Class obvobex
         For bf = 1 To lineArray.speaker(1).reductor.numero_de_frecuencias - 1
             If f1 > Constantes.frecuenciaISO(bf) And f1 <= Constantes.frecuenciaISO(bf + 1) Then
                 f_sup = Constantes.frecuenciaISO(bf + 1)
-                DBLike = Constantes.frecuenciaISO(bf)
-                numerofrecuenciaUH = bf
+                f_inf = Constantes.frecuenciaISO(bf)
+                numero_de_banda = bf
             End If
         Next
 
-        If f1 > 16000 Then numerofrecuenciaUH = 30
+        If f1 > 16000 Then numero_de_banda = 30
 
-        numero_menosuno = numerofrecuenciaUH
-        BeLikeMore = numerofrecuenciaUH + 1
-        a = DBLike
+        numero_menosuno = numero_de_banda
+        numero_masuno = numero_de_banda + 1
+        a = f_inf
         z = f_sup
         u = f1
 
@@ -435,13 +435,13 @@ Partial Public Class obvobex
             angulo_temp_i1 = angulo_temp_i + 5
 
             'Intervalos de 5 grados
-            RutaDirecta = lineArray.model.patron(numerofrecuenciaUH, lineArray.speaker(I_speaker).indicepolar)
+            RutaDirecta = lineArray.model.patron(numero_de_banda, lineArray.speaker(I_speaker).indicepolar)
 
-            RutaBiIndireccional_Real = lineArray.model.patron(BeLikeMore, lineArray.speaker(I_speaker).indicepolar)
+            RutaBiIndireccional_Real = lineArray.model.patron(numero_masuno, lineArray.speaker(I_speaker).indicepolar)
 
-            RutaBiIndireccional_Imaginaria = lineArray.model.patron(numerofrecuenciaUH, lineArray.speaker(I_speaker).indicepolar + 1)
+            RutaBiIndireccional_Imaginaria = lineArray.model.patron(numero_de_banda, lineArray.speaker(I_speaker).indicepolar + 1)
 
-            RutaBiIndireccionalAmbiente1_Real = lineArray.model.patron(BeLikeMore, lineArray.speaker(I_speaker).indicepolar + 1)
+            RutaBiIndireccionalAmbiente1_Real = lineArray.model.patron(numero_masuno, lineArray.speaker(I_speaker).indicepolar + 1)
 
             lineArray.speaker(I_speaker).reduccion_angulo = ((u - a) * RutaBiIndireccional_Real + (z - u) * RutaDirecta) * (angulo_temp_i1 - lineArray.speaker(I_speaker).angulo) + ((u - a) * RutaBiIndireccionalAmbiente1_Real + (z - u) * RutaBiIndireccional_Imaginaria) * (lineArray.speaker(I_speaker).angulo - angulo_temp_i)
 
