@@ -255,18 +255,12 @@ Partial Public Class obvobex
         Dim campo, campoauxiliar As Graphics
         Dim i As Integer
         Dim ejehor, ejever As Single
-        Dim lapizdeeje As Pen
-        Dim lapizderejilla As Pen
-        Dim tipoletra As Font
         Dim memoria As Bitmap
         ' Works on a copy of the current image; PictureBox1.Image must already be set, because a
         ' Bitmap cannot be built from Nothing.
         memoria = New Bitmap(PictureBox1.Image)
         Dim j, k As Integer
         campo = Graphics.FromImage(memoria)
-        lapizdeeje = New Pen(Color.Black, 0)
-        lapizderejilla = New Pen(Color.LightGray, 0)
-        tipoletra = New Font("arial", 10)
         ' Layer order matters: the grid goes first and microphones last, so later items paint over
         ' earlier ones.
         campo = dibujaRejillas(campo)
@@ -278,9 +272,6 @@ Partial Public Class obvobex
 
         campo.DrawImage(memoria, 0, 0)
         campo.Dispose()
-        lapizdeeje.Dispose()
-        lapizderejilla.Dispose()
-        tipoletra.Dispose()
 
         Dim imagenanterior As Image = PictureBox1.Image
         PictureBox1.Image = memoria

@@ -104,14 +104,10 @@ Partial Public Class obvobex
         ' drawing.
         board = New Bitmap(PictureBox1.Width(), PictureBox1.Height())
         aa = Graphics.FromImage(board)
-        Dim rellenar As New Pen(Color.Black, 0)
-        Dim rellenar1 As New Pen(Color.LightGray, 0)
         aa.FillRectangle(Brushes.White, 0, 0, PictureBox1.Width(), PictureBox1.Height())
         aa.DrawImage(board, 0, 0)
         PictureBox1.Image = board
         aa.Dispose()
-        rellenar.Dispose()
-        rellenar1.Dispose()
     End Sub
     Public Sub borrar_instalacion()
         Dim imagenfuente As Image

@@ -10,17 +10,12 @@ Partial Public Class obvobex
         'DIBUJADO DE HUMANOS
 
         Dim g As Graphics
-        Dim col As System.Drawing.Color
         Dim foto As Bitmap
         Dim px1, py1, px2, py2, px As Integer
-
-        Dim lapiz As Pen
 
         Dim flechas_atras_jalando(2) As Point
         foto = PictureBox1.Image
         g = Graphics.FromImage(foto)
-        col = Drawing.Color.Black
-        lapiz = New Pen(col, 0)
         For px = 1 To 50
 
 
@@ -118,7 +113,6 @@ Partial Public Class obvobex
 
         g.DrawImage(foto, 0, 0)
         g.Dispose()
-        lapiz.Dispose()
         PictureBox1.Image = foto
 
         dibuja.numerodelineas.Text = numerodelineas

@@ -306,15 +306,8 @@ Partial Public Class obvobex
 
     Private Sub dibujargrilla()
         Dim b, a As Integer
-        Dim portadaaux As Image
 
-
-        portadaaux = PictureBox1.Image
-        Dim bitmapa As New Bitmap(portadaaux)
-        bitmapa.Dispose()
-
-        ' This is the displayed image itself, not the copy in bitmapa, so the grid is drawn in
-        ' place.
+        ' This is the displayed image itself, so the grid is drawn in place.
         Dim bitmapa2 As Bitmap = PictureBox1.Image
 
         ' Silver lines every 10 pixels, one plan unit at zoom 1. The image must be at least 500 by
