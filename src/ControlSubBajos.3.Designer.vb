@@ -1,4 +1,0 @@
-Partial Class ControlSubBajos
-    Inherits System.Windows.Forms.UserControl
-
-End Class
