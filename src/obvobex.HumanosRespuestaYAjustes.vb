@@ -4,7 +4,8 @@ Partial Public Class obvobex
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Draws up to 50 humans onto PictureBox1's bitmap, skipping any whose estado is False.
+    ''' Draws up to numero_maximo_de_humanos humans onto PictureBox1's bitmap, skipping any whose estado
+    ''' is False.
     ''' </summary>
     Sub dibuja_humanos()
         'DIBUJADO DE HUMANOS
@@ -16,7 +17,7 @@ Partial Public Class obvobex
         Dim flechas_atras_jalando(2) As Point
         foto = PictureBox1.Image
         g = Graphics.FromImage(foto)
-        For px = 1 To 50
+        For px = 1 To numero_maximo_de_humanos
 
 
             ' In erase mode with the button up, only the human at indicedmenor is red; every other

@@ -468,7 +468,7 @@ Partial Public Class obvobex
         numerodelineas = 0
 
         Me.humano(0) = New humano
-        For persona_nro = 1 To 50
+        For persona_nro = 1 To numero_maximo_de_humanos
             Me.humano(persona_nro) = New humano
         Next
 

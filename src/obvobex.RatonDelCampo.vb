@@ -233,7 +233,7 @@ Partial Public Class obvobex
                     End If
                 End If
             Next
-            For lin = 1 To 50
+            For lin = 1 To numero_maximo_de_humanos
 
                 If humano(lin).estado = True Then
                     xini = humano(lin).corazon.x

@@ -468,8 +468,8 @@ Partial Public Class obvobex
     End Sub
     Private Sub borrartodosloshumanos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim i As Integer
-        ' Clears a fixed 50 slots of humano.
-        For i = 1 To 50
+        ' Clears every slot of humano.
+        For i = 1 To numero_maximo_de_humanos
             humano(i).estado = False
         Next i
         numero_de_humanos = 0

@@ -84,14 +84,14 @@ Partial Public Class obvobex
 
                 Dim i As Integer
                 i = 1
-                ' Scans the fixed range 1 to 50 whatever numero_de_humanos holds; only estado is
-                ' cleared and the count is kept.
+                ' Scans every slot up to numero_maximo_de_humanos whatever numero_de_humanos holds;
+                ' only estado is cleared and the count is kept.
                 Do
                     If humano(i).corazon.x < xsuelta And humano(i).corazon.x > xapreta And humano(i).corazon.y < yapreta And humano(i).corazon.y > ysuelta Then
                         humano(i).estado = False
                     End If
                     i += 1
-                Loop Until i > 50
+                Loop Until i > numero_maximo_de_humanos
 
                 i = 1
                 Do
