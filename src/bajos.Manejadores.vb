@@ -69,7 +69,7 @@ Partial Public Class bajos
     ''' Handles all ten Y boxes. Every slot is resynced, not just the one that fired, and the
     ''' response is recalculated once at the end.
     ''' </summary>
-    Private Sub cajadelosx_valuechangued(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cajay1_bajos.ValueChanged, cajay2_bajos.ValueChanged, cajay3_bajos.ValueChanged, cajay4_bajos.ValueChanged, cajay5_bajos.ValueChanged, cajay6_bajos.ValueChanged, cajay9_bajos.ValueChanged, cajay10_bajos.ValueChanged, cajay7_bajos.ValueChanged, cajay8_bajos.ValueChanged
+    Private Sub cajadelosy_valuechanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cajay1_bajos.ValueChanged, cajay2_bajos.ValueChanged, cajay3_bajos.ValueChanged, cajay4_bajos.ValueChanged, cajay5_bajos.ValueChanged, cajay6_bajos.ValueChanged, cajay9_bajos.ValueChanged, cajay10_bajos.ValueChanged, cajay7_bajos.ValueChanged, cajay8_bajos.ValueChanged
         ' While obvobex.esmiprimeravezsubbajo is set, changes to the boxes are not copied into the
         ' model.
         If obvobex.esmiprimeravezsubbajo Then
