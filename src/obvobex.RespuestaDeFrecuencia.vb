@@ -157,7 +157,6 @@ Partial Public Class obvobex
                         Else
                             splsuma_real_final = 20 * Log10(splsuma_real)
                         End If
-                        splsuma_real = 0.0
 
                         ' The 0.1 floor keeps the curve defined when the sum is empty or silent.
                         If splsuma_real_final > 200 Then splsuma_real_final = 200
