@@ -395,9 +395,9 @@ Public Class instalacion
         ' Each call starts from the hidden backup images as fresh copies, so earlier labels and
         ' lines are not drawn over again.
         Dim original_rejilla_x = New Bitmap(barraxrespaldo.Image)
-        base_imagen_rejilla_x = barrax.Image
+        Dim anterior_rejilla_x As Image = barrax.Image
         barrax.Image = original_rejilla_x
-        If base_imagen_rejilla_x IsNot Nothing Then base_imagen_rejilla_x.Dispose()
+        If anterior_rejilla_x IsNot Nothing Then anterior_rejilla_x.Dispose()
         Dim anterior_rejilla_y As Image = barray.Image
         base_imagen_rejilla_y = barrayrespaldo.Image
         Dim original_rejilla_y = New Bitmap(base_imagen_rejilla_y)
