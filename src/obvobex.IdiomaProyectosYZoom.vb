@@ -6,7 +6,6 @@ Partial Public Class obvobex
     ''' other, or switching languages leaves stale text.
     ''' </summary>
     Public Sub cambio_de_idioma(ByVal idioma_escogido As String)
-        idioma_escogido = "ingles"
         If idioma_escogido = "ingles" Then
             idioma = "ingles"
 

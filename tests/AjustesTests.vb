@@ -49,6 +49,7 @@ Public Class AjustesTests
                File.Delete(ajustes)
                Assert.Equal(1.0F, f.unidad_de_medida)
                Assert.Equal("m", f.letra_de_unidad_de_medida)
+               Assert.Equal("Generar", f.botongenerar.Text)
                Assert.False(f.controles_deshabilitados)
                ' 8 boxes hanging from (4, 5) end above 2 m; 16 reach below it.
                Dim cajas = Controles.controlLineArray.numerodeclusters
