@@ -123,20 +123,20 @@ Partial Public Class bajos
         obvobex.controles_deshabilitados = False
     End Sub
     ''' <summary>
-    ''' Unlike the overload above, x and y are written to the boxes without dividing by
-    ''' unidad_de_medida.
+    ''' x and y are in the unit shown, as in the memory boxes, and are multiplied by
+    ''' unidad_de_medida like the values of the X and Y boxes.
     ''' </summary>
     Public Sub nuevosubbajo(ByVal cual As Integer, ByVal x As Double, ByVal y As Double)
         obvobex.subbajo(cual).estado = True
-        obvobex.subbajo(cual).imagen.ubicacion.X = x
-        obvobex.subbajo(cual).imagen.ubicacion.Y = y
+        obvobex.subbajo(cual).imagen.ubicacion.X = x * obvobex.unidad_de_medida
+        obvobex.subbajo(cual).imagen.ubicacion.Y = y * obvobex.unidad_de_medida
 
         obvobex.subbajo(cual).imagen.actualizar_puntos()
         obvobex.variacion_respuesta_frecuencia()
         obvobex.controles_deshabilitados = True
         obvobex.controlBajosEstado(cual).Checked = True
-        obvobex.controlBajosX(cual).Value = obvobex.subbajo(cual).imagen.ubicacion.X
-        obvobex.controlBajosY(cual).Value = obvobex.subbajo(cual).imagen.ubicacion.Y
+        obvobex.controlBajosX(cual).Value = obvobex.subbajo(cual).imagen.ubicacion.X / obvobex.unidad_de_medida
+        obvobex.controlBajosY(cual).Value = obvobex.subbajo(cual).imagen.ubicacion.Y / obvobex.unidad_de_medida
         obvobex.controles_deshabilitados = False
     End Sub
     Public Sub dibuja_linea_de_prueba()

@@ -197,8 +197,8 @@ Partial Public Class obvobex
         If apretado > 111 And apretado < 122 Then
             ' Commas become periods because Val, which reads these boxes back, accepts only a
             ' period as the decimal separator.
-            xmemoria.Text = Replace(xahora, ",", ".")
-            ymemoria.Text = Replace(yahora, ",", ".")
+            xmemoria.Text = Replace(xahora / unidad_de_medida, ",", ".")
+            ymemoria.Text = Replace(yahora / unidad_de_medida, ",", ".")
         End If
 
         If apretado = 112 Then nuevo_mic_en_p_inmediato(1)

@@ -35,4 +35,30 @@ Public Class SubsTests
                End Try
            End Sub)
     End Sub
+
+    <Fact>
+    Public Sub En_pies_un_set_pone_el_sub_donde_se_hizo_click_o_se_pulso_F5()
+        EnYDeshacer(Sub(f)
+               f.cambio_de_unidad_de_medida("imperial")
+               f.tabprincipal.SelectedTab = f.TabPage4
+               Try
+                   Raton(f, "OnMouseMove", 20, 2)
+                   Raton(f, "OnMouseClick", 20, 2)
+                   f.sets_bajos(3).PerformClick()
+                   Assert.Equal(20.0, f.subbajo(3).imagen.ubicacion.X, 1)
+                   Assert.Equal(2.0, f.subbajo(3).imagen.ubicacion.Y, 1)
+                   Assert.Equal(Val(f.xinmediato.Text), CDbl(f.controlBajosX(3).Value), 2)
+
+                   Raton(f, "OnMouseMove", 30, 4)
+                   Levantar(f.PictureBox1, "OnPreviewKeyDown", New PreviewKeyDownEventArgs(Keys.F5))
+                   Assert.Equal(Val(f.xinmediato.Text), Val(f.xmemoria.Text), 2)
+                   f.sets_bajos(4).PerformClick()
+                   Assert.Equal(30.0, f.subbajo(4).imagen.ubicacion.X, 1)
+                   Assert.Equal(4.0, f.subbajo(4).imagen.ubicacion.Y, 1)
+               Finally
+                   f.cambio_de_unidad_de_medida("metros")
+                   f.tabprincipal.SelectedTab = f.TabPage3
+               End Try
+           End Sub)
+    End Sub
 End Class
