@@ -196,8 +196,9 @@ Partial Public Class obvobex
                 Else
                     muestraDialogoParaGuardarProyecto()
                 End If
-                ' The caller goes ahead whatever the Save dialog returns.
-                Return True
+                ' The caller goes ahead only if the project was written; a Save dialog left with
+                ' Cancel keeps it.
+                Return proyecto_guardado_boolean
             Case "No"
                 Return True
             Case "Cancel"

@@ -74,6 +74,12 @@ Public Class ProyectoTests
                Assert.Equal(0, c.Terminar())
                Assert.Equal(12, f.lineArray.numero_de_speakers)
 
+               ' Yes, then Cancel in the Save dialog: nothing is written, so the project stays.
+               c = New Contestador(Pulsar("Yes"), Pulsar("Cancel"))
+               f.Button22.PerformClick()
+               Assert.Equal(0, c.Terminar())
+               Assert.Equal(12, f.lineArray.numero_de_speakers)
+
                c = New Contestador(Pulsar("Yes"), Escribir(ruta))
                f.Button22.PerformClick()
                Assert.Equal(0, c.Terminar())
